@@ -1,0 +1,55 @@
+Partial Class FormOrderPIC2012
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProductsTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.ProductsTableAdapter
+    Friend WithEvents JalvitiaDataSet As zalreVan.jalvitiaDataSet
+    Friend WithEvents ProductsBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents 类别ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 供应商ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示全部ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBoxUnitsInStock As System.Windows.Forms.TextBox
+    Friend WithEvents BarCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ProductNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxCantidad As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonADD As System.Windows.Forms.Button
+    Friend WithEvents UserCodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonReset As System.Windows.Forms.Button
+    Friend WithEvents ButtonADDPerdido As System.Windows.Forms.Button
+    Friend WithEvents UnitPriceTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ProductsRemoteDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TextBoxFind As System.Windows.Forms.TextBox
+    Friend WithEvents ButtonFind As System.Windows.Forms.Button
+    Friend WithEvents CategoriesTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.CategoriesTableAdapter
+    Friend WithEvents CategoriesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CategoryIDComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Products1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Products1TableAdapter As zalreVan.jalvitiaDataSetTableAdapters.Products1TableAdapter
+    Friend WithEvents PicturePictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBoxPID As System.Windows.Forms.TextBox
+    Friend WithEvents ProductsRemoteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProductsRemoteTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.ProductsRemoteTableAdapter
+    Friend WithEvents Products11BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Products11TableAdapter As zalreVan.jalvitiaDataSetTableAdapters.Products11TableAdapter
+    Friend WithEvents CheckBoxOrderPIC2010_Bulto2 As System.Windows.Forms.CheckBox
+    Friend WithEvents UnitPriceTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxQuantityPerUnit2nd As System.Windows.Forms.TextBox
+    Friend WithEvents ProductName2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBoxOrder2010PIC_showPrice2 As System.Windows.Forms.CheckBox
+    Friend WithEvents LabelSize As System.Windows.Forms.Label
+    Friend WithEvents TextBoxQuantityPerUnit As System.Windows.Forms.TextBox
+    Friend WithEvents LinkLabelUpdate As System.Windows.Forms.LinkLabel
+    Friend WithEvents PanelBulto2 As System.Windows.Forms.Panel
+End Class

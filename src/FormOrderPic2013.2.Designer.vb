@@ -1,0 +1,63 @@
+Partial Class FormOrderPic2013
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ProductsRemoteBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ProductsRemoteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents JalvitiaDataSet As zalreVan.jalvitiaDataSet
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ProductsRemoteTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.ProductsRemoteTableAdapter
+    Friend WithEvents ProductsRemoteDataGridViewInit As System.Windows.Forms.DataGridView
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents ButtonFirst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ButtonPrevious As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ButtonNext As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ButtonLast As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents 类别ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 供应商ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 显示全部ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductsBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents LabelP1 As System.Windows.Forms.Label
+    Friend WithEvents LabelP2 As System.Windows.Forms.Label
+    Friend WithEvents LabelP4 As System.Windows.Forms.Label
+    Friend WithEvents LabelP3 As System.Windows.Forms.Label
+    Friend WithEvents ProductsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CategoriesTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.CategoriesTableAdapter
+    Friend WithEvents CategoriesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ProductsTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.ProductsTableAdapter
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Products11BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Products1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Products1TableAdapter As zalreVan.jalvitiaDataSetTableAdapters.Products1TableAdapter
+    Friend WithEvents Products11TableAdapter As zalreVan.jalvitiaDataSetTableAdapters.Products11TableAdapter
+    Friend WithEvents PanelUP As System.Windows.Forms.Panel
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents PanelP2 As System.Windows.Forms.Panel
+    Friend WithEvents UnitPriceTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents QuantityPerUnitTextBox As System.Windows.Forms.TextBox
+
+End Class

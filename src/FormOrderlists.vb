@@ -1,0 +1,47 @@
+Public Class FormOrderlists
+
+    Private Sub FormOrderlists_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        '这行代码将数据加载到表“JalvitiaDataSet.Orders”中。您可以根据需要移动或删除它。
+        Try
+            ' Any fill error is swallowed, leaving the order list empty.
+            OrdersTableAdapter.Fill(JalvitiaDataSet.Orders)
+
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub OrdersDataGridView_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OrdersDataGridView.CellClick
+        ' Column 0 holds OrderID, and the details grid binds through the order relation, so only
+        ' the clicked order's lines show.
+        Try
+            '这行代码将数据加载到表“JalvitiaDataSet.Order_Details”中。您可以根据需要移动或删除它。
+            Order_DetailsTableAdapter.Fill(JalvitiaDataSet.Order_Details, OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value)
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+
+    Private Sub OrdersDataGridView_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles OrdersDataGridView.CellContentClick
+
+
+    End Sub
+
+    Private Sub 打开ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 打开ToolStripMenuItem.Click
+        If OrdersDataGridView.CurrentRow Is Nothing Then Exit Sub
+        ' Both version checks run independently, so if both flags are set, both sheet forms load
+        ' the order.
+        If Is2013 Then
+            Dim x As Integer
+            x = OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value
+            FormOrderPic2013.loadOrders(x)
+        End If
+        If Is2012 Then
+            Dim y As Integer
+            y = OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value
+            FormOrderPIC2012.loadOrders(y)
+        End If
+    End Sub
+End Class
