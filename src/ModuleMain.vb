@@ -1,0 +1,83 @@
+Imports System.Data.SqlClient
+Imports System.IO
+
+''' <summary>
+''' Program-wide variables and routines that the forms and MyApplication use unqualified.
+''' </summary>
+Module ModuleMain
+    ''' <summary>The last step a handler reached, written into error logs.</summary>
+    Public ErrLocation As String = ""
+    ''' <summary>The employee named in log lines; empty until something sets it.</summary>
+    Public EmployeID As String = ""
+    ''' <summary>The program's folder.</summary>
+    Public AppPath As String = Application.StartupPath
+    ''' <summary>The customer number handed to FormClienteInfo, which hands back its INSERT statement.</summary>
+    Public CustomerInfoID As String
+    ''' <summary>Which picture-order form is open.</summary>
+    Public Is2012 As Boolean
+    Public Is2013 As Boolean
+    ''' <summary>The current order as calc leaves it: product codes, quantities and prices, PidCount items.</summary>
+    Public PidI() As String
+    Public PidC() As Decimal
+    Public PidPrice() As Decimal
+    Public PidCount As Integer
+
+    ''' <summary>
+    ''' Adds a row to Sys_log_All. A system warning passes ("0", message, 9999); the order screens pass
+    ''' a saved order's number and total.
+    ''' </summary>
+    Public Sub Set_log_sale(ByVal OrderID As String, ByVal Employye As String, ByVal SubTotal As Decimal)
+        Using con As New SqlConnection(My.Settings.ConnectionString)
+            con.Open()
+            Dim cmd As New SqlCommand("INSERT INTO [Sys_log_All] ([OrderID],[Employye],[OrderDate],[SubTotal]) VALUES (@OrderID,@Employye,@OrderDate,@SubTotal)", con)
+            cmd.Parameters.AddWithValue("@OrderID", CInt(OrderID))
+            cmd.Parameters.AddWithValue("@Employye", Employye)
+            cmd.Parameters.AddWithValue("@OrderDate", Now)
+            cmd.Parameters.AddWithValue("@SubTotal", SubTotal)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>The product's picture bytes, or Nothing when it has none.</summary>
+    Public Function SQL_quiryIMG(ByVal ProductID As Integer) As Object
+        Using con As New SqlConnection(My.Settings.ConnectionString)
+            con.Open()
+            Dim cmd As New SqlCommand("SELECT [Image] FROM [Products] WHERE [ProductID]=@ProductID", con)
+            cmd.Parameters.AddWithValue("@ProductID", ProductID)
+            Dim obj As Object = cmd.ExecuteScalar()
+            If IsDBNull(obj) Then Return Nothing
+            Return obj
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs a one-value query and returns the first column of the first row; with NullAsEmpty, no value
+    ''' comes back as an empty string.
+    ''' </summary>
+    Public Function SQL_quiry1(ByVal sql As String, Optional ByVal NullAsEmpty As Boolean = False) As Object
+        Using con As New SqlConnection(My.Settings.ConnectionString)
+            con.Open()
+            Dim obj As Object = New SqlCommand(sql, con).ExecuteScalar()
+            If NullAsEmpty AndAlso (obj Is Nothing OrElse IsDBNull(obj)) Then Return ""
+            Return obj
+        End Using
+    End Function
+
+    ''' <summary>The value as text with two decimals; text that is not a number throws.</summary>
+    Public Function FormatNumber_SaleGarritecBits(ByVal value As Object) As String
+        Return Format(CDec(value), "0.00")
+    End Function
+
+    Public Function FormatNumber_SaleDiamelBits(ByVal value As Object) As String
+        Return FormatNumber_SaleGarritecBits(value)
+    End Function
+
+    ''' <summary>Writes the order held in PidI/PidC/PidPrice to a text file, one line an item: code, quantity, price.</summary>
+    Public Sub Save_P(ByVal path As String)
+        Using sw As New StreamWriter(path, False)
+            For i As Integer = 0 To PidCount - 1
+                sw.WriteLine(PidI(i) & vbTab & PidC(i) & vbTab & PidPrice(i))
+            Next
+        End Using
+    End Sub
+End Module
