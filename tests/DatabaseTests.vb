@@ -1,0 +1,46 @@
+Imports System.Data.SqlClient
+Imports zalreVan
+
+' The module's routines against the SQL Server stand-in that tests/run starts.
+<Collection("UI")>
+Public Class DatabaseTests
+
+    Friend Shared Function Execute(sql As String, ParamArray values() As Object) As Object
+        Using con As New SqlConnection(My.Settings.ConnectionString)
+            con.Open()
+            Dim cmd As New SqlCommand(sql, con)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Friend Shared Function AddProduct(barCode As String, userCode As String, name As String, price As Decimal, Optional image As Byte() = Nothing) As Integer
+        Return Convert.ToInt32(Execute("INSERT INTO [Products] ([BarCode],[UserCode],[ProductName],[UnitPrice],[Image]) VALUES (@p0,@p1,@p2,@p3,@p4); SELECT SCOPE_IDENTITY()",
+                                       barCode, userCode, name, price, If(CObj(image), DBNull.Value)))
+    End Function
+
+    <Fact>
+    Public Sub SetLogSaleWritesARow()
+        Set_log_sale("42", "(pc)[7] 测试日志", 12.5D)
+        Assert.Equal(12.5D, Execute("SELECT [SubTotal] FROM [Sys_log_All] WHERE [Employye]=@p0 AND [OrderID]=42", "(pc)[7] 测试日志"))
+    End Sub
+
+    <Fact>
+    Public Sub SqlQuiryImgReturnsPictureOrNothing()
+        Dim bytes As Byte() = {1, 2, 3, 4, 5}
+        Dim withPicture = AddProduct("IMG-1", "U-IMG-1", "有图产品", 1D, bytes)
+        Dim withoutPicture = AddProduct("IMG-2", "U-IMG-2", "无图产品", 1D)
+        Assert.Equal(bytes, SQL_quiryIMG(withPicture))
+        Assert.Null(SQL_quiryIMG(withoutPicture))
+    End Sub
+
+    <Fact>
+    Public Sub SqlQuiry1ReturnsFirstValueOrEmpty()
+        AddProduct("Q1-BAR", "Q1-USER", "查询产品", 2D)
+        Assert.Equal("查询产品", SQL_quiry1("SELECT [ProductName] FROM [Products] where [BarCode]=N'Q1-BAR'", True))
+        Assert.Equal("", SQL_quiry1("SELECT [ProductName] FROM [Products] where [BarCode]=N'NONE'", True))
+        Assert.Null(SQL_quiry1("SELECT [ProductName] FROM [Products] where [BarCode]=N'NONE'"))
+    End Sub
+End Class
