@@ -6,7 +6,7 @@ Imports zalreVan
 Public Class DatabaseTests
 
     Friend Shared Function Execute(sql As String, ParamArray values() As Object) As Object
-        Using con As New SqlConnection(My.Settings.ConnectionString)
+        Using con As New SqlConnection(Global.zalreVan.My.Settings.ConnectionString)
             con.Open()
             Dim cmd As New SqlCommand(sql, con)
             For i = 0 To values.Length - 1
