@@ -666,6 +666,49 @@ Partial Public Class jalvitiaDataSet
             End Get
         End Property
 
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Friend Sub InitVars()
+            Me.columnCategoryID = MyBase.Columns("CategoryID")
+            Me.columnCategoryName = MyBase.Columns("CategoryName")
+            Me.columnDescription = MyBase.Columns("Description")
+            Me.columnPicture = MyBase.Columns("Picture")
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Private Sub InitClass()
+            Me.columnCategoryID = New Global.System.Data.DataColumn("CategoryID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCategoryID)
+            Me.columnCategoryName = New Global.System.Data.DataColumn("CategoryName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCategoryName)
+            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescription)
+            Me.columnPicture = New Global.System.Data.DataColumn("Picture", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPicture)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCategoryID}, True))
+            Me.columnCategoryID.AutoIncrement = True
+            Me.columnCategoryID.AutoIncrementSeed = -1
+            Me.columnCategoryID.AutoIncrementStep = -1
+            Me.columnCategoryID.AllowDBNull = False
+            Me.columnCategoryID.ReadOnly = True
+            Me.columnCategoryID.Unique = True
+            Me.columnDescription.MaxLength = 1073741823
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CategoriesRow(builder)
+        End Function
+
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CategoriesRow)
+        End Function
+
     End Class
 
 End Class

@@ -4,7 +4,11 @@ Option Explicit On
 Partial Public Class jalvitiaDataSet
     Inherits Global.System.Data.DataSet
     
+    Public Delegate Sub CustomersRowChangeEventHandler(ByVal sender As Object, ByVal e As CustomersRowChangeEvent)
+    
     Public Delegate Sub Products1RowChangeEventHandler(ByVal sender As Object, ByVal e As Products1RowChangeEvent)
+    
+    Public Delegate Sub Products11RowChangeEventHandler(ByVal sender As Object, ByVal e As Products11RowChangeEvent)
     
     Public Delegate Sub ProductsRemoteRowChangeEventHandler(ByVal sender As Object, ByVal e As ProductsRemoteRowChangeEvent)
     

@@ -131,14 +131,231 @@ Partial Public Class jalvitiaDataSet
             End Get
         End Property
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnProductID = MyBase.Columns("ProductID")
+            Me.columnBarCode = MyBase.Columns("BarCode")
+            Me.columnUserCode = MyBase.Columns("UserCode")
+            Me.columnProductName = MyBase.Columns("ProductName")
+            Me.columnProductName2 = MyBase.Columns("ProductName2")
+            Me.columnProductName3 = MyBase.Columns("ProductName3")
+            Me.columnProductName5 = MyBase.Columns("ProductName5")
+            Me.columnQuantityTotal = MyBase.Columns("QuantityTotal")
+            Me.columnTax = MyBase.Columns("Tax")
+            Me.columnSupplierID = MyBase.Columns("SupplierID")
+            Me.columnCategoryID = MyBase.Columns("CategoryID")
+            Me.columnUnitPrice = MyBase.Columns("UnitPrice")
+            Me.columnUnitsInStock = MyBase.Columns("UnitsInStock")
+            Me.columnUnitsOnOrder = MyBase.Columns("UnitsOnOrder")
+            Me.columnReorderLevel = MyBase.Columns("ReorderLevel")
+            Me.columnDiscontinued = MyBase.Columns("Discontinued")
+            Me.columnMarketingNO = MyBase.Columns("MarketingNO")
+            Me.columnPicture = MyBase.Columns("Picture")
+            Me.columnUnitPrice2 = MyBase.Columns("UnitPrice2")
+            Me.columnUnitPrice3 = MyBase.Columns("UnitPrice3")
+            Me.columnUnitPrice4 = MyBase.Columns("UnitPrice4")
+            Me.columnPricePurchase = MyBase.Columns("PricePurchase")
+            Me.columnRemark = MyBase.Columns("Remark")
+            Me.columnBigProductID = MyBase.Columns("BigProductID")
+            Me.columnUnitsOnPurchase = MyBase.Columns("UnitsOnPurchase")
+            Me.columnImage = MyBase.Columns("Image")
+            Me.columnQuantityPerUnit = MyBase.Columns("QuantityPerUnit")
+            Me.columnQuantityPerUnit2nd = MyBase.Columns("QuantityPerUnit2nd")
+            Me.columnDiscount = MyBase.Columns("Discount")
+            Me.columnUnits2InStock = MyBase.Columns("Units2InStock")
+            Me.columnUnits3InStock = MyBase.Columns("Units3InStock")
+            Me.columnProductName4 = MyBase.Columns("ProductName4")
+            Me.columnPriceTransport = MyBase.Columns("PriceTransport")
+            Me.columnPriceFactory = MyBase.Columns("PriceFactory")
+            Me.columnDtoExipDate = MyBase.Columns("DtoExipDate")
+            Me.columntimestamp = MyBase.Columns("timestamp")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnProductID = New Global.System.Data.DataColumn("ProductID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProductID)
+            Me.columnBarCode = New Global.System.Data.DataColumn("BarCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBarCode)
+            Me.columnUserCode = New Global.System.Data.DataColumn("UserCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUserCode)
+            Me.columnProductName = New Global.System.Data.DataColumn("ProductName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProductName)
+            Me.columnProductName2 = New Global.System.Data.DataColumn("ProductName2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProductName2)
+            Me.columnProductName3 = New Global.System.Data.DataColumn("ProductName3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProductName3)
+            Me.columnProductName5 = New Global.System.Data.DataColumn("ProductName5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProductName5)
+            Me.columnQuantityTotal = New Global.System.Data.DataColumn("QuantityTotal", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantityTotal)
+            Me.columnTax = New Global.System.Data.DataColumn("Tax", GetType(Single), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTax)
+            Me.columnSupplierID = New Global.System.Data.DataColumn("SupplierID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSupplierID)
+            Me.columnCategoryID = New Global.System.Data.DataColumn("CategoryID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCategoryID)
+            Me.columnUnitPrice = New Global.System.Data.DataColumn("UnitPrice", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitPrice)
+            Me.columnUnitsInStock = New Global.System.Data.DataColumn("UnitsInStock", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitsInStock)
+            Me.columnUnitsOnOrder = New Global.System.Data.DataColumn("UnitsOnOrder", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitsOnOrder)
+            Me.columnReorderLevel = New Global.System.Data.DataColumn("ReorderLevel", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReorderLevel)
+            Me.columnDiscontinued = New Global.System.Data.DataColumn("Discontinued", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiscontinued)
+            Me.columnMarketingNO = New Global.System.Data.DataColumn("MarketingNO", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMarketingNO)
+            Me.columnPicture = New Global.System.Data.DataColumn("Picture", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPicture)
+            Me.columnUnitPrice2 = New Global.System.Data.DataColumn("UnitPrice2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitPrice2)
+            Me.columnUnitPrice3 = New Global.System.Data.DataColumn("UnitPrice3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitPrice3)
+            Me.columnUnitPrice4 = New Global.System.Data.DataColumn("UnitPrice4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitPrice4)
+            Me.columnPricePurchase = New Global.System.Data.DataColumn("PricePurchase", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPricePurchase)
+            Me.columnRemark = New Global.System.Data.DataColumn("Remark", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRemark)
+            Me.columnBigProductID = New Global.System.Data.DataColumn("BigProductID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBigProductID)
+            Me.columnUnitsOnPurchase = New Global.System.Data.DataColumn("UnitsOnPurchase", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnitsOnPurchase)
+            Me.columnImage = New Global.System.Data.DataColumn("Image", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImage)
+            Me.columnQuantityPerUnit = New Global.System.Data.DataColumn("QuantityPerUnit", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantityPerUnit)
+            Me.columnQuantityPerUnit2nd = New Global.System.Data.DataColumn("QuantityPerUnit2nd", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnQuantityPerUnit2nd)
+            Me.columnDiscount = New Global.System.Data.DataColumn("Discount", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiscount)
+            Me.columnUnits2InStock = New Global.System.Data.DataColumn("Units2InStock", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnits2InStock)
+            Me.columnUnits3InStock = New Global.System.Data.DataColumn("Units3InStock", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnits3InStock)
+            Me.columnProductName4 = New Global.System.Data.DataColumn("ProductName4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProductName4)
+            Me.columnPriceTransport = New Global.System.Data.DataColumn("PriceTransport", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceTransport)
+            Me.columnPriceFactory = New Global.System.Data.DataColumn("PriceFactory", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPriceFactory)
+            Me.columnDtoExipDate = New Global.System.Data.DataColumn("DtoExipDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDtoExipDate)
+            Me.columntimestamp = New Global.System.Data.DataColumn("timestamp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columntimestamp)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnProductID}, true))
+            Me.columnProductID.AutoIncrement = true
+            Me.columnProductID.AutoIncrementSeed = -1
+            Me.columnProductID.AutoIncrementStep = -1
+            Me.columnProductID.AllowDBNull = false
+            Me.columnProductID.ReadOnly = true
+            Me.columnProductID.Unique = true
+            Me.columnUserCode.AllowDBNull = false
+            Me.columnProductName.AllowDBNull = false
+            Me.columnUnitPrice.AllowDBNull = false
+            Me.columnPicture.MaxLength = 1073741823
+            Me.columnRemark.MaxLength = 1073741823
+            Me.columnQuantityPerUnit.AllowDBNull = false
+            Me.columnQuantityPerUnit2nd.AllowDBNull = false
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ProductsRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ProductsRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitExpressions()
+            'Units2InStock and Units3InStock are not read by the adapter, but nothing here says
+            'what they compute, so no expression is set on them.
+        End Sub
+        
     End Class
     
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema"),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
     Partial Public Class CustomersDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnCompanyName As Global.System.Data.DataColumn
+        
+        Private columnContactName As Global.System.Data.DataColumn
+        
+        Private columnAddress As Global.System.Data.DataColumn
+        
+        Private columnAddressNumber As Global.System.Data.DataColumn
+        
+        Private columnCity As Global.System.Data.DataColumn
+        
+        Private columnRegion As Global.System.Data.DataColumn
+        
+        Private columnPostalCode As Global.System.Data.DataColumn
+        
+        Private columnPhone As Global.System.Data.DataColumn
+        
+        Private columnFax As Global.System.Data.DataColumn
+        
+        Private columnConsumerOnOrder As Global.System.Data.DataColumn
+        
+        Private columnConsumerOnPurchase As Global.System.Data.DataColumn
+        
+        Private columnRemark As Global.System.Data.DataColumn
+        
+        Private columnLastPurchaseDate As Global.System.Data.DataColumn
+        
+        Private columnPayDays As Global.System.Data.DataColumn
+        
+        Private columnPrepaid As Global.System.Data.DataColumn
+        
+        Private columnHomePage As Global.System.Data.DataColumn
+        
+        Private columnTaxNumber As Global.System.Data.DataColumn
+        
+        Private columnOrder As Global.System.Data.DataColumn
+        
+        Private columnCustomerID As Global.System.Data.DataColumn
+        
+        Private columnAttachTax As Global.System.Data.DataColumn
+        
+        Private columnTaxType As Global.System.Data.DataColumn
+        
+        Private columnPicture As Global.System.Data.DataColumn
+        
+        Private columnDiscount As Global.System.Data.DataColumn
+        
+        Private columnAccount_Status As Global.System.Data.DataColumn
+        
+        Private columnPriceType As Global.System.Data.DataColumn
+        
+        Private columnVIPID As Global.System.Data.DataColumn
+        
+        Private columnEmployeeID As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Customers"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New(ByVal initExpressions As Boolean)
