@@ -112,6 +112,8 @@ Partial Class FormOrderlists
         '
         Me.Order_DetailsBindingSource.DataMember = "FK_Order_Details_Orders"
         Me.Order_DetailsBindingSource.DataSource = Me.OrdersBindingSource
+        'Mono clears DataMember when DataSource is set after it, so it is set again here.
+        Me.Order_DetailsBindingSource.DataMember = "FK_Order_Details_Orders"
         '
         'Order_DetailsTableAdapter
         '
