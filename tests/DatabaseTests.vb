@@ -1,11 +1,19 @@
 Imports System.Data.SqlClient
 Imports zalreVan
 
-' The module's routines against the SQL Server stand-in that tests/run starts.
-<Collection("UI")>
-Public Class DatabaseTests
+''' <summary>Test helpers: the SQL Server stand-in that tests/run starts on port 14333.</summary>
+Friend Module TestDatabase
+    ''' <summary>
+    ''' Points the program at the stand-in; Mono's settings provider does not read a test assembly's
+    ''' config, so the settings are set here.
+    ''' </summary>
+    Sub Use()
+        Dim standIn = "Data Source=127.0.0.1,14333;Initial Catalog=jalvitia;User ID=sa;Password=sa"
+        Global.zalreVan.My.Settings("ConnectionString") = standIn
+        Global.zalreVan.My.Settings("jalvitiaConnectionString") = standIn
+    End Sub
 
-    Friend Shared Function Execute(sql As String, ParamArray values() As Object) As Object
+    Function Execute(sql As String, ParamArray values() As Object) As Object
         Using con As New SqlConnection(Global.zalreVan.My.Settings.ConnectionString)
             con.Open()
             Dim cmd As New SqlCommand(sql, con)
@@ -16,10 +24,19 @@ Public Class DatabaseTests
         End Using
     End Function
 
-    Friend Shared Function AddProduct(barCode As String, userCode As String, name As String, price As Decimal, Optional image As Byte() = Nothing) As Integer
-        Return Convert.ToInt32(Execute("INSERT INTO [Products] ([BarCode],[UserCode],[ProductName],[UnitPrice],[Image]) VALUES (@p0,@p1,@p2,@p3,@p4); SELECT SCOPE_IDENTITY()",
-                                       barCode, userCode, name, price, If(CObj(image), DBNull.Value)))
+    Function AddProduct(barCode As String, userCode As String, name As String, price As Decimal, Optional image As Byte() = Nothing, Optional categoryID As Object = Nothing) As Integer
+        Return Convert.ToInt32(Execute("INSERT INTO [Products] ([BarCode],[UserCode],[ProductName],[UnitPrice],[Image],[CategoryID]) VALUES (@p0,@p1,@p2,@p3,@p4,@p5); SELECT SCOPE_IDENTITY()",
+                                       barCode, userCode, name, price, If(CObj(image), DBNull.Value), If(categoryID, DBNull.Value)))
     End Function
+End Module
+
+' The module's routines against the stand-in.
+<Collection("UI")>
+Public Class DatabaseTests
+
+    Public Sub New()
+        TestDatabase.Use()
+    End Sub
 
     <Fact>
     Public Sub SetLogSaleWritesARow()
