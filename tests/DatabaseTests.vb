@@ -41,7 +41,7 @@ Public Class DatabaseTests
     <Fact>
     Public Sub SetLogSaleWritesARow()
         Set_log_sale("42", "(pc)[7] 测试日志", 12.5D)
-        Assert.Equal(12.5D, Execute("SELECT [SubTotal] FROM [Sys_log_All] WHERE [Employye]=@p0 AND [OrderID]=42", "(pc)[7] 测试日志"))
+        Assert.Equal(12.5D, CDec(Execute("SELECT [SubTotal] FROM [Sys_log_All] WHERE [Employye]=@p0 AND [OrderID]=42", "(pc)[7] 测试日志")))
     End Sub
 
     <Fact>
