@@ -4,4 +4,35 @@
 ''' </summary>
 Public Class FormMainMenu
 
+    Private Sub 图片下单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 图片下单ToolStripMenuItem.Click
+        FormOrderPIC2012.Show()
+        Is2012 = True
+        FormOrderPIC2012.loadProduct()
+    End Sub
+
+    Private Sub 图片墙下单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 图片墙下单ToolStripMenuItem.Click
+        FormOrderPic2013.Show()
+        Is2013 = True
+        FormOrderPic2013.loadProduct()
+    End Sub
+
+    Private Sub 订单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 订单ToolStripMenuItem.Click
+        FormOrderlists.Show()
+    End Sub
+
+    Private Sub 客户ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 客户ToolStripMenuItem.Click
+        ' FormClienteInfo takes the customer number in CustomerInfoID and leaves its INSERT statement there.
+        CustomerInfoID = InputBox("客户号", "客户")
+        If CustomerInfoID.Length = 0 Then Exit Sub
+        FormClienteInfo.ShowDialog()
+        MsgBox(CustomerInfoID, MsgBoxStyle.OkOnly, "客户")
+    End Sub
+
+    Private Sub 更新ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 更新ToolStripMenuItem.Click
+        FormOrderPIC2010_Sync.Show()
+    End Sub
+
+    Private Sub 设置ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 设置ToolStripMenuItem.Click
+        FormOrderPIC_Config.ShowDialog()
+    End Sub
 End Class

@@ -52,4 +52,23 @@ Partial Class FormOrderPIC2012
     Friend WithEvents TextBoxQuantityPerUnit As System.Windows.Forms.TextBox
     Friend WithEvents LinkLabelUpdate As System.Windows.Forms.LinkLabel
     Friend WithEvents PanelBulto2 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents 有图ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 无图ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Cantidad As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnDel As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents price As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnName As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnUsercode As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PanelUP As System.Windows.Forms.Panel
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents CustomersTableAdapter As zalreVan.jalvitiaDataSetTableAdapters.CustomersTableAdapter
+    Friend WithEvents LabelTotal As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

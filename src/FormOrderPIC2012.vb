@@ -187,7 +187,7 @@ Partial Public Class FormOrderPIC2012
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         FormOrderPIC2010_Sync.Show()
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide.Click
 
         ProductsBindingNavigator.Visible = Not (ProductsBindingNavigator.Visible)
         If ProductsBindingNavigator.Visible = False Then
@@ -211,7 +211,7 @@ Partial Public Class FormOrderPIC2012
     End Sub
 
 
-    Private Sub CheckBoxPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBoxPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrice2.CheckedChanged
         If CheckBoxPrice2.Checked = True Then
             ' These are fixed offsets for the two panel positions.
             PanelP2.Top = 2
@@ -232,7 +232,7 @@ Partial Public Class FormOrderPIC2012
         End Try
     End Sub
 
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         ' The timer is stopped first so that the clicks below cannot start a second tick before
         ' this one ends.
         Timer2.Enabled = False
@@ -278,7 +278,7 @@ Partial Public Class FormOrderPIC2012
         PictureBox1.Visible = False
     End Sub
 
-    Private Sub LinkLabelConfig_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabelConfig_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelConfig.LinkClicked
         FormOrderPIC_Config.ShowDialog()
         ' The config form is closed after its dialog returns, and then products are reloaded to
         ' pick up any changes.
@@ -286,12 +286,12 @@ Partial Public Class FormOrderPIC2012
         Me.loadProduct()
     End Sub
 
-    Private Sub LabelTotal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LabelTotal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTotal.Click
         showPrice = Not showPrice
         calc()
     End Sub
 
-    Private Sub ButtonHide2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonHide2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide2.Click
 
         ProductsRemoteDataGridView.Visible = Not (ProductsRemoteDataGridView.Visible)
         If ProductsRemoteDataGridView.Visible = False Then
@@ -346,7 +346,7 @@ Partial Public Class FormOrderPIC2012
         DsCmd1.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             ' Locking needs no code, but unlocking needs the exact code compared below. Any other
             ' input leaves the lock on.
@@ -379,15 +379,163 @@ Partial Public Class FormOrderPIC2012
         End Try
     End Sub
 
-    Private Sub 有图ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 有图ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 有图ToolStripMenuItem.Click
         ProductsRemoteTableAdapter.FillByIMGisNotNull(JalvitiaDataSet.ProductsRemote)
     End Sub
 
-    Private Sub 无图ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 无图ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 无图ToolStripMenuItem.Click
         ProductsRemoteTableAdapter.FillByIMGisNull(JalvitiaDataSet.ProductsRemote)
     End Sub
 
     Private Sub PicturePictureBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PicturePictureBox.Click
 
+    End Sub
+
+    Private PriceTotal As Double
+
+    Private Sub FormOrderPIC2012_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The picture column follows the setting whenever it changes, e.g. in the config dialog.
+        AddHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
+    End Sub
+
+    Private Sub FormOrderPIC2012_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
+    End Sub
+
+    ''' <summary>
+    ''' Fills the category box and the product list, then applies the picture-column setting.
+    ''' </summary>
+    Public Sub loadProduct()
+        ' init stays False while the boxes fill, so the category box does not filter the list.
+        init = False
+        Try
+            Me.CategoriesTableAdapter.Fill(Me.JalvitiaDataSet.Categories)
+            Me.ProductsRemoteTableAdapter.Fill(Me.JalvitiaDataSet.ProductsRemote)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        init = True
+        CheckBox2_CheckedChanged_1(Me, EventArgs.Empty)
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds PidI, PidC, PidPrice, PidCount and the total from the order lines. A line whose
+    ''' barcode, quantity or price cannot be read is left out.
+    ''' </summary>
+    Private Sub calc()
+        ReDim PidI(ProductsRemoteDataGridView.RowCount)
+        ReDim PidC(ProductsRemoteDataGridView.RowCount)
+        ReDim PidPrice(ProductsRemoteDataGridView.RowCount)
+        PidCount = 0
+        Dim iTotal As Double = 0
+        For Each row As DataGridViewRow In ProductsRemoteDataGridView.Rows
+            Try
+                PidI(PidCount) = row.Cells("BarCode").Value.ToString
+                PidC(PidCount) = row.Cells("Cantidad").Value
+                PidPrice(PidCount) = row.Cells("price").Value
+                iTotal += PidC(PidCount) * PidPrice(PidCount)
+                PidCount += 1
+            Catch ex As Exception
+            End Try
+        Next
+        PriceTotal = iTotal
+        ' Hiding the price only masks the label.
+        If showPrice Then
+            LabelTotal.Text = FormatNumber_SaleDiamelBits(iTotal).ToString
+        Else
+            LabelTotal.Text = "0.00"
+        End If
+        TextBoxCantidad.Focus()
+    End Sub
+
+    Private Sub ButtonADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonADD.Click
+        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        Dim row As DataRowView = ProductsBindingSource.Current
+        If My.Settings.Language = "es-ES" Then
+            msg2 = "Borra"
+        Else
+            msg2 = "去除"
+        End If
+        ' The price boxes hold the formatted prices, the second one after its copy rule.
+        Dim price As Decimal = CDec(IIf(My.Settings.OrdersUsePrice2, UnitPriceTextBox2.Text, UnitPriceTextBox.Text))
+        Dim pic As Image = Nothing
+        If ProductsRemoteDataGridView.Columns("ColumnPIC").Visible Then
+            pic = IIf(PictureBox1.Visible, PictureBox1.Image, PictureBox2.Image)
+        End If
+        ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, price, pic, row("ProductName"), row("UserCode"))
+        calc()
+    End Sub
+
+    Private Sub TextBoxCantidad_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxCantidad.TextChanged
+        ButtonADD.Enabled = IsNumeric(TextBoxCantidad.Text)
+    End Sub
+
+    Private Sub ProductsRemoteDataGridView_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellContentClick
+        If e.RowIndex >= 0 AndAlso ProductsRemoteDataGridView.Columns(e.ColumnIndex) Is ColumnDel Then
+            ProductsRemoteDataGridView.Rows.RemoveAt(e.RowIndex)
+            calc()
+        End If
+    End Sub
+
+    Private Sub ProductsRemoteDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellClick
+        If e.RowIndex < 0 OrElse ProductsRemoteDataGridView.Columns(e.ColumnIndex) Is ColumnDel Then Exit Sub
+        Dim i As Integer = ProductsBindingSource.Find("ProductID", ProductsRemoteDataGridView.Rows(e.RowIndex).Cells("ProductID").Value)
+        If i >= 0 Then ProductsBindingSource.Position = i
+    End Sub
+
+    Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
+        ProductsRemoteDataGridView.Rows.Clear()
+        calc()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the order lines as a new order with its details, logs it and starts an empty order.
+    ''' </summary>
+    Private Sub ButtonADDPerdido_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonADDPerdido.Click
+        If ProductsRemoteDataGridView.RowCount = 0 Then Exit Sub
+        calc()
+        Try
+            Set_log_sale(Save_Order(ProductsRemoteDataGridView, DateTimePicker1.Value, PriceTotal), "(" & My.Computer.Name & ")[" & EmployeID & "] 图片下单 保存订单", PriceTotal)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        ProductsRemoteDataGridView.Rows.Clear()
+        calc()
+    End Sub
+
+    Private Sub ButtonFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFind.Click
+        If TextBoxFind.Text.Length = 0 Then
+            ProductsRemoteTableAdapter.Fill(JalvitiaDataSet.ProductsRemote)
+        Else
+            ProductsRemoteTableAdapter.FillBySQL(JalvitiaDataSet.ProductsRemote, "%" & TextBoxFind.Text & "%")
+        End If
+    End Sub
+
+    Private Sub TextBoxFind_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxFind.TextChanged
+        ' A scanned barcode or user code moves the product list to its product.
+        Dim i As Integer = ProductsBindingSource.Find("BarCode", TextBoxFind.Text)
+        If i < 0 Then i = ProductsBindingSource.Find("UserCode", TextBoxFind.Text)
+        If i >= 0 Then ProductsBindingSource.Position = i
+    End Sub
+
+    Private Sub CategoryIDComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryIDComboBox.SelectedIndexChanged
+        If init AndAlso IsNumeric(CategoryIDComboBox.SelectedValue) Then
+            ProductsRemoteTableAdapter.FillByCategoryID(JalvitiaDataSet.ProductsRemote, CategoryIDComboBox.SelectedValue)
+        End If
+    End Sub
+
+    Private Sub 类别ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 类别ToolStripMenuItem.Click
+        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        ProductsRemoteTableAdapter.FillByCategoryID(JalvitiaDataSet.ProductsRemote, ProductsBindingSource.Current("CategoryID"))
+    End Sub
+
+    Private Sub 供应商ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 供应商ToolStripMenuItem.Click
+        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        ProductsRemoteTableAdapter.FillBySupplierID(JalvitiaDataSet.ProductsRemote, ProductsBindingSource.Current("SupplierID"))
+    End Sub
+
+    Private Sub 显示全部ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示全部ToolStripMenuItem.Click
+        ProductsRemoteTableAdapter.Fill(JalvitiaDataSet.ProductsRemote)
     End Sub
 End Class

@@ -59,5 +59,16 @@ Partial Class FormOrderPic2013
     Friend WithEvents PanelP2 As System.Windows.Forms.Panel
     Friend WithEvents UnitPriceTextBox2 As System.Windows.Forms.TextBox
     Friend WithEvents QuantityPerUnitTextBox As System.Windows.Forms.TextBox
-
+    Friend WithEvents SupplierIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Units2InStockDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Units3InStockDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DtoExipDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductName4DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProductName2DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CategoryIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ColumnDel As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents ColumnPIC As System.Windows.Forms.DataGridViewImageColumn
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents OrdersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Button1 As System.Windows.Forms.Button
 End Class

@@ -67,7 +67,7 @@ Partial Public Class FormOrderPic2013
 
     End Sub
 
-    Private Sub ButtonHide2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ButtonHide2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide2.Click
         ProductsRemoteDataGridView.Visible = Not ProductsRemoteDataGridView.Visible
         If Not ProductsRemoteDataGridView.Visible Then
             ButtonHide2.Text = "△"
@@ -136,12 +136,12 @@ Partial Public Class FormOrderPic2013
         TextBoxCantidad.Focus()
     End Sub
 
-    Private Sub LabelTotal_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LabelTotal_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTotal.Click
         showPrice = Not showPrice
         calc()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer runs once; it disables itself before maximizing.
         Timer1.Enabled = False
         WindowState = FormWindowState.Maximized
@@ -152,7 +152,7 @@ Partial Public Class FormOrderPic2013
 
     End Sub
 
-    Private Sub ComboBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ComboBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ComboBox1.MouseClick
         Try
             Me.OrdersTableAdapter.Fill(Me.JalvitiaDataSet.Orders)
         Catch ex As Exception
@@ -160,7 +160,7 @@ Partial Public Class FormOrderPic2013
         End Try
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' SelectedValue can be non-numeric while the list is binding, so no order is loaded then.
         If Not IsNumeric(ComboBox1.SelectedValue) Then
             Exit Sub
@@ -216,7 +216,7 @@ Partial Public Class FormOrderPic2013
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
 
             ' Unlocking requires the code, but locking does not. The setting is saved so it
@@ -250,4 +250,313 @@ Partial Public Class FormOrderPic2013
         End Try
     End Sub
 
+    Private Out_mem As Boolean 'memory out of range
+    Private init As Boolean
+    Private test_add As Boolean
+    ''' <summary>The row of the product list that the first place of the picture wall shows.</summary>
+    Private pageStart As Integer
+
+    ''' <summary>
+    ''' Fills the category box and the product list, applies the picture-column setting and shows the
+    ''' first page of pictures.
+    ''' </summary>
+    Public Sub loadProduct()
+        ' init stays False while the boxes fill, so the category box does not filter the list.
+        init = False
+        Try
+            Me.CategoriesTableAdapter.Fill(Me.JalvitiaDataSet.Categories)
+            Me.ProductsRemoteTableAdapter.Fill(Me.JalvitiaDataSet.ProductsRemote)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        init = True
+        ProductsRemoteDataGridView.Columns("ColumnPIC").Visible = My.Settings.Order2010PIC_noColPic
+        showPage(0)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the four products from the given row on in PictureBox1 to PictureBox4, their row numbers
+    ''' in Label1 to Label4 and their prices in LabelP1 to LabelP4; a place past the end stays empty.
+    ''' </summary>
+    Private Sub showPage(ByVal start As Integer)
+        pageStart = Math.Max(0, start)
+        Dim boxes() As PictureBox = {PictureBox1, PictureBox2, PictureBox3, PictureBox4}
+        Dim labels() As Label = {Label1, Label2, Label3, Label4}
+        Dim prices() As Label = {LabelP1, LabelP2, LabelP3, LabelP4}
+        For k As Integer = 0 To 3
+            boxes(k).Image = Nothing
+            labels(k).Text = ""
+            prices(k).Text = ""
+            If pageStart + k < ProductsBindingSource.Count Then
+                Dim row As DataRowView = ProductsBindingSource(pageStart + k)
+                labels(k).Text = pageStart + k
+                If Not IsDBNull(row("UnitPrice")) Then prices(k).Text = FormatNumber_SaleGarritecBits(row("UnitPrice"))
+                Try
+                    Dim obj As Object = SQL_quiryIMG(row("ProductID"))
+                    If obj IsNot Nothing Then boxes(k).Image = Image.FromStream(New IO.MemoryStream(CType(obj, Byte()), True))
+                Catch ex As Exception
+                End Try
+            End If
+        Next
+        If pageStart < ProductsBindingSource.Count Then ProductsBindingSource.Position = pageStart
+    End Sub
+
+    Private Sub ButtonFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFirst.Click
+        showPage(0)
+    End Sub
+
+    Private Sub ButtonPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPrevious.Click
+        showPage(pageStart - 4)
+    End Sub
+
+    Private Sub ButtonNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNext.Click
+        If pageStart + 4 < ProductsBindingSource.Count Then showPage(pageStart + 4)
+    End Sub
+
+    Private Sub ButtonLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonLast.Click
+        showPage(((ProductsBindingSource.Count - 1) \ 4) * 4)
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click, PictureBox1.MouseHover, PictureBox2.Click, PictureBox2.MouseHover, PictureBox3.Click, PictureBox3.MouseHover
+        ' As PictureBox4_Click does with Label4 and CheckBox5.
+        Dim k As Integer = Array.IndexOf(New PictureBox() {PictureBox1, PictureBox2, PictureBox3}, sender)
+        Dim labels() As Label = {Label1, Label2, Label3}
+        Dim checks() As CheckBox = {CheckBox2, CheckBox3, CheckBox4, CheckBox5}
+        Try
+            If IsNumeric(labels(k).Text) = True Then
+                ProductsRemoteDataGridViewInit.CurrentCell = ProductsRemoteDataGridViewInit.Item(1, CInt(labels(k).Text))
+            End If
+            For i As Integer = 0 To 3
+                checks(i).Visible = (i = k)
+            Next
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub PictureBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDoubleClick, PictureBox2.MouseDoubleClick, PictureBox3.MouseDoubleClick
+        ' As PictureBox4_MouseDoubleClick does with Label4.
+        Dim box As PictureBox = sender
+        Dim label As Label = {Label1, Label2, Label3}(Array.IndexOf(New PictureBox() {PictureBox1, PictureBox2, PictureBox3}, box))
+        If IsNumeric(label.Text) = True And box.Image IsNot Nothing Then
+            FormOrderPIC_PicBox.Height = Me.Height - 100
+            FormOrderPIC_PicBox.Width = Me.Width - 100
+            FormOrderPIC_PicBox.Show()
+            FormOrderPIC_PicBox.PicturePictureBox.Image = box.Image
+        End If
+    End Sub
+
+    Private Sub BindingNavigatorCountItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorCountItem.Click
+        If MsgBox("测试/中断测试内存性能吗?", MsgBoxStyle.YesNo, "测试") = MsgBoxResult.Yes Then
+            Timer2.Enabled = Not Timer2.Enabled
+            test_add = Not test_add
+        End If
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        ' The memory test: adds each product of the list in turn, its position as quantity, and
+        ' saves the order to a file after the last one.
+        Timer2.Enabled = False
+        TextBoxCantidad.Text = BindingNavigatorPositionItem.Text
+        ButtonADD.PerformClick()
+        BindingNavigatorMoveNextItem.PerformClick()
+        Timer2.Enabled = BindingNavigatorMoveLastItem.Enabled
+        test_add = Timer2.Enabled
+        Try
+            If test_add = False Then
+                Save_P(AppPath & "\OrderPIC2010_temp.txt")
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ButtonADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonADD.Click
+        If ProductsBindingSource.Current Is Nothing OrElse Not IsNumeric(TextBoxCantidad.Text) Then Exit Sub
+        Dim row As DataRowView = ProductsBindingSource.Current
+        If My.Settings.Language = "es-ES" Then
+            msg2 = "Borra"
+        Else
+            msg2 = "去除"
+        End If
+        Dim price As Decimal = CDec(IIf(My.Settings.OrdersUsePrice2, UnitPriceTextBox2.Text, UnitPriceTextBox.Text))
+        Dim pic As Image = Nothing
+        If ColumnPIC.Visible Then
+            pic = IIf(PicturePictureBox.Visible, PicturePictureBox.Image, PicturePictureBox2.Image)
+        End If
+        ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, price, pic, row("ProductName"))
+        calc()
+    End Sub
+
+    Private Sub ProductsRemoteDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellClick
+        If e.RowIndex < 0 Then Exit Sub
+        If ProductsRemoteDataGridView.Columns(e.ColumnIndex) Is ColumnDel Then
+            ProductsRemoteDataGridView.Rows.RemoveAt(e.RowIndex)
+            calc()
+        Else
+            Dim i As Integer = ProductsBindingSource.Find("ProductID", ProductsRemoteDataGridView.Rows(e.RowIndex).Cells("ProductID").Value)
+            If i >= 0 Then ProductsBindingSource.Position = i
+        End If
+    End Sub
+
+    Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
+        ' calc leaves an empty grid alone, so the total is cleared here.
+        ProductsRemoteDataGridView.Rows.Clear()
+        PidCount = 0
+        PriceTotal = 0
+        LabelTotal.Text = "0.00"
+    End Sub
+
+    ''' <summary>
+    ''' Saves the order lines as a new order with its details, logs it and starts an empty order.
+    ''' </summary>
+    Private Sub ButtonADDPerdido_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonADDPerdido.Click
+        If ProductsRemoteDataGridView.RowCount = 0 Then Exit Sub
+        calc()
+        Try
+            Set_log_sale(Save_Order(ProductsRemoteDataGridView, DateTimePicker1.Value, PriceTotal), "(" & My.Computer.Name & ")[" & EmployeID & "] 图片墙下单 保存订单", PriceTotal)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        ButtonReset_Click(sender, e)
+    End Sub
+
+    Private Sub ButtonFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFind.Click
+        If TextBoxFind.Text.Length = 0 Then
+            ProductsRemoteTableAdapter.Fill(JalvitiaDataSet.ProductsRemote)
+        Else
+            ProductsRemoteTableAdapter.FillBySQL(JalvitiaDataSet.ProductsRemote, "%" & TextBoxFind.Text & "%")
+        End If
+        showPage(0)
+    End Sub
+
+    Private Sub ButtonHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide.Click
+        ProductsBindingNavigator.Visible = Not (ProductsBindingNavigator.Visible)
+        ButtonHide.Text = IIf(ProductsBindingNavigator.Visible, "<<", ">>")
+        My.Settings.Order2010PIC_showNaviBar = ProductsBindingNavigator.Visible
+        My.Settings.Save()
+    End Sub
+
+    Private Sub CategoryIDComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CategoryIDComboBox.SelectedIndexChanged
+        If init AndAlso IsNumeric(CategoryIDComboBox.SelectedValue) Then
+            ProductsRemoteTableAdapter.FillByCategoryID(JalvitiaDataSet.ProductsRemote, CategoryIDComboBox.SelectedValue)
+            showPage(0)
+        End If
+    End Sub
+
+    Private Sub 类别ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 类别ToolStripMenuItem.Click
+        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        ProductsRemoteTableAdapter.FillByCategoryID(JalvitiaDataSet.ProductsRemote, ProductsBindingSource.Current("CategoryID"))
+        showPage(0)
+    End Sub
+
+    Private Sub 供应商ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 供应商ToolStripMenuItem.Click
+        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        ProductsRemoteTableAdapter.FillBySupplierID(JalvitiaDataSet.ProductsRemote, ProductsBindingSource.Current("SupplierID"))
+        showPage(0)
+    End Sub
+
+    Private Sub 显示全部ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 显示全部ToolStripMenuItem.Click
+        ProductsRemoteTableAdapter.Fill(JalvitiaDataSet.ProductsRemote)
+        showPage(0)
+    End Sub
+
+    Private Sub CheckBoxOrder2010PIC_showPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOrder2010PIC_showPrice2.CheckedChanged
+        LabelSize.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
+        ProductName2TextBox.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
+        QuantityPerUnitTextBox.Visible = Not (CheckBoxOrder2010PIC_showPrice2.Checked)
+        LabelQuantityPerUnit2nd_2.Visible = Not (CheckBoxOrder2010PIC_showPrice2.Checked)
+        PanelBulto2.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
+        My.Settings.Save()
+    End Sub
+
+    Private Sub CheckBoxPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrice2.CheckedChanged
+        PanelP2.Top = IIf(CheckBoxPrice2.Checked, 2, 51)
+    End Sub
+
+    Private Sub LinkLabelUpdate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelUpdate.LinkClicked
+        FormOrderPIC2010_Sync.Show()
+    End Sub
+
+    Private Sub ProductsRemoteDataGridView_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellMouseLeave
+        PicturePictureBox.Visible = False
+    End Sub
+
+    Private Sub UnitPriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitPriceTextBox.TextChanged
+        Try
+            UnitPriceTextBox.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox.Text).ToString
+        Catch ex As Exception
+            UnitPriceTextBox.Text = "0.00"
+        End Try
+    End Sub
+
+    Private Sub UnitPriceTextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitPriceTextBox2.TextChanged
+        Try
+            ' With the setting on, a zero second price takes the first price.
+            If IsNumeric(UnitPriceTextBox.Text) = True AndAlso IsNumeric(UnitPriceTextBox2.Text) = True AndAlso (My.Settings.OrdersUsePrice2 = True And CDbl(UnitPriceTextBox2.Text) = 0 And CDbl(UnitPriceTextBox.Text) <> 0) Then
+                UnitPriceTextBox2.Text = UnitPriceTextBox.Text
+            End If
+        Catch ex As Exception
+        End Try
+        Try
+            UnitPriceTextBox2.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox2.Text).ToString
+        Catch ex As Exception
+            UnitPriceTextBox2.Text = "0.00"
+        End Try
+    End Sub
+
+    Private Sub TextBoxPID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPID.TextChanged
+        ' As FormOrderPIC2012's handler, with PicturePictureBox and PicturePictureBox2.
+        Try
+            ErrLocation = "A"
+            If TextBoxPID.Text.Length > 0 Then
+                Dim obj As Object
+                If test_add = False Then
+                    obj = SQL_quiryIMG(TextBoxPID.Text)
+                Else
+                    obj = ProductsTableAdapter.ScalarQueryPicture(CInt(TextBoxPID.Text))
+                End If
+                ErrLocation = "A2"
+                If obj Is Nothing OrElse obj.ToString.Length = 0 Then
+                    PicturePictureBox.Image = Nothing
+                    PicturePictureBox2.Image = Nothing
+                Else
+                    ErrLocation = "A5"
+                    Dim b() As Byte = obj
+                    Dim MS As New IO.MemoryStream(b, True)
+                    If PicturePictureBox2.Visible = False Then
+                        PicturePictureBox.Image = Image.FromStream(MS)
+                        PicturePictureBox.Visible = True
+                    Else
+                        PicturePictureBox2.Image = Image.FromStream(MS)
+                    End If
+                End If
+            End If
+            ErrLocation = "A66"
+        Catch ex As Exception
+            ErrLocation = "B"
+            PicturePictureBox.Image = Nothing
+            PicturePictureBox2.Image = Nothing
+            PicturePictureBox2.Visible = True
+            PicturePictureBox.Visible = False
+            Try
+                Set_log_sale("0", "(" & My.Computer.Name & ")[" & EmployeID & "][系统警告] 图片下单切换图片错误：" & ex.Message & ",禁用图片列以清理内存", 9999)
+                My.Application.Log.WriteException(ex, TraceEventType.Critical, "图片下单切换图片错误 " & My.Computer.Clock.GmtTime.ToString)
+            Catch ex2 As Exception
+            End Try
+            Try
+                ErrLocation = "c"
+                For i As Integer = 0 To ProductsRemoteDataGridView.RowCount - 1
+                    ProductsRemoteDataGridView.Rows(i).Cells("ColumnPIC").Value = Nothing
+                Next
+                Threading.Thread.Sleep(1000)
+                GC.Collect()
+            Catch ex2 As Exception
+            End Try
+            ErrLocation = "f"
+            Out_mem = True
+            My.Settings.Order2010PIC_noColPic = False
+            ColumnPIC.Visible = False
+        End Try
+        ErrLocation = "A-end"
+    End Sub
 End Class

@@ -5,6 +5,10 @@ Public Class FormOrderlists
         Try
             ' Any fill error is swallowed, leaving the order list empty.
             OrdersTableAdapter.Fill(JalvitiaDataSet.Orders)
+            ' Mono's grid takes its columns from the list it is bound to, so the lines grid is bound
+            ' again once the orders, and with them the lines of the current order, are there.
+            Order_DetailsDataGridView.DataSource = Nothing
+            Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
 
         Catch ex As Exception
 

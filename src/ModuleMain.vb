@@ -80,4 +80,27 @@ Module ModuleMain
             Next
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Saves an order screen's lines (columns ProductID, Cantidad and price) as a new order: a row in
+    ''' Orders and one in [Order Details] a line, with the product's codes and name. Returns the OrderID.
+    ''' </summary>
+    Public Function Save_Order(ByVal lines As DataGridView, ByVal RequiredDate As Date, ByVal SubTotal As Decimal) As Integer
+        Using con As New SqlConnection(My.Settings.ConnectionString)
+            con.Open()
+            Dim cmd As New SqlCommand("INSERT INTO [Orders] ([Odate],[RequiredDate],[SubTotal]) VALUES (@Odate,@RequiredDate,@SubTotal); SELECT CAST(SCOPE_IDENTITY() AS int)", con)
+            cmd.Parameters.AddWithValue("@Odate", Now)
+            cmd.Parameters.AddWithValue("@RequiredDate", RequiredDate)
+            cmd.Parameters.AddWithValue("@SubTotal", SubTotal)
+            Save_Order = cmd.ExecuteScalar()
+            For Each row As DataGridViewRow In lines.Rows
+                cmd = New SqlCommand("INSERT INTO [Order Details] ([OrderID],[ProductID],[BarCode],[UserCode],[ProductName],[Quantity],[UnitPrice]) SELECT @OrderID,[ProductID],[BarCode],[UserCode],[ProductName],@Quantity,@UnitPrice FROM [Products] WHERE [ProductID]=@ProductID", con)
+                cmd.Parameters.AddWithValue("@OrderID", Save_Order)
+                cmd.Parameters.AddWithValue("@ProductID", CInt(row.Cells("ProductID").Value))
+                cmd.Parameters.AddWithValue("@Quantity", CDec(row.Cells("Cantidad").Value))
+                cmd.Parameters.AddWithValue("@UnitPrice", CDec(row.Cells("price").Value))
+                cmd.ExecuteNonQuery()
+            Next
+        End Using
+    End Function
 End Module
