@@ -14,3 +14,34 @@ Friend Module TestUI
         Next
     End Sub
 End Module
+
+Friend Module TestDialogs
+    ''' <summary>
+    ''' Answers the next modal dialog (MsgBox, InputBox) as a user would: types the text, if any, into
+    ''' its box and presses the button that gives the result.
+    ''' </summary>
+    Sub AnswerNextDialog(result As DialogResult, Optional text As String = Nothing)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick,
+            Sub()
+                Dim dialog = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)
+                If dialog Is Nothing Then Return
+                t.Stop()
+                Dim all = AllControls(dialog)
+                Dim box = all.OfType(Of TextBox).FirstOrDefault()
+                If text IsNot Nothing Then box.Text = text
+                Dim button = all.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = result)
+                If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = result
+            End Sub
+        t.Start()
+    End Sub
+
+    Function AllControls(parent As Control) As List(Of Control)
+        Dim list As New List(Of Control)
+        For Each c As Control In parent.Controls
+            list.Add(c)
+            list.AddRange(AllControls(c))
+        Next
+        Return list
+    End Function
+End Module
