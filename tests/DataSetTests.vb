@@ -84,7 +84,7 @@ Public Class DataSetTests
 
     <Fact>
     Public Sub ProductFiltersReturnTheRightProducts()
-        AddProduct("FLT-BAR-1", "FLT-U1", "过滤有图", 1D, {1, 2})
+        AddProduct("FLT-BAR-1", "FLT-U1", "过滤有图", 1D, PictureBytes())
         AddProduct("FLT-BAR-2", "FLT-U2", "过滤无图", 1D)
         Dim adapter As New ProductsRemoteTableAdapter
         Dim table As New jalvitiaDataSet.ProductsRemoteDataTable

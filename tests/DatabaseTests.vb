@@ -13,6 +13,14 @@ Friend Module TestDatabase
         Global.zalreVan.My.Settings("jalvitiaConnectionString") = standIn
     End Sub
 
+    ''' <summary>A small picture as the database keeps it.</summary>
+    Function PictureBytes() As Byte()
+        Using bmp As New Drawing.Bitmap(8, 6), ms As New IO.MemoryStream
+            bmp.Save(ms, Drawing.Imaging.ImageFormat.Png)
+            Return ms.ToArray()
+        End Using
+    End Function
+
     Function Execute(sql As String, ParamArray values() As Object) As Object
         Using con As New SqlConnection(Global.zalreVan.My.Settings.ConnectionString)
             con.Open()
@@ -46,7 +54,7 @@ Public Class DatabaseTests
 
     <Fact>
     Public Sub SqlQuiryImgReturnsPictureOrNothing()
-        Dim bytes As Byte() = {1, 2, 3, 4, 5}
+        Dim bytes = PictureBytes()
         Dim withPicture = AddProduct("IMG-1", "U-IMG-1", "有图产品", 1D, bytes)
         Dim withoutPicture = AddProduct("IMG-2", "U-IMG-2", "无图产品", 1D)
         Assert.Equal(bytes, SQL_quiryIMG(withPicture))
