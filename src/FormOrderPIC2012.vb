@@ -398,6 +398,12 @@ Partial Public Class FormOrderPIC2012
         AddHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
     End Sub
 
+    Private Sub FormOrderPIC2012_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' The product boxes only show the product: under Mono a value they cannot write back, such as
+        ' an empty price 2, cancels the closing, so the screen closes all the same.
+        e.Cancel = False
+    End Sub
+
     Private Sub FormOrderPIC2012_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         RemoveHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
     End Sub

@@ -256,6 +256,12 @@ Partial Public Class FormOrderPic2013
     ''' <summary>The row of the product list that the first place of the picture wall shows.</summary>
     Private pageStart As Integer
 
+    Private Sub FormOrderPic2013_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' The product boxes only show the product: under Mono a value they cannot write back, such as
+        ' an empty price 2, cancels the closing, so the screen closes all the same.
+        e.Cancel = False
+    End Sub
+
     ''' <summary>
     ''' Fills the category box and the product list, applies the picture-column setting and shows the
     ''' first page of pictures.

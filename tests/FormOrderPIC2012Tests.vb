@@ -37,6 +37,7 @@ Public Class FormOrderPIC2012Tests
     Public Sub Dispose() Implements IDisposable.Dispose
         form.Close()
         Pump()
+        Assert.True(form.IsDisposed)
     End Sub
 
     Private Sub AddLine(index As Integer, quantity As String)
