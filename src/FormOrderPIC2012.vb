@@ -462,8 +462,9 @@ Partial Public Class FormOrderPIC2012
         Else
             msg2 = "去除"
         End If
-        ' The price boxes hold the formatted prices, the second one after its copy rule.
-        Dim price As Decimal = CDec(IIf(My.Settings.OrdersUsePrice2, UnitPriceTextBox2.Text, UnitPriceTextBox.Text))
+        ' As the price boxes show it: a second price that is zero or missing takes the first.
+        Dim price As Decimal = row("UnitPrice")
+        If My.Settings.OrdersUsePrice2 AndAlso Not IsDBNull(row("UnitPrice2")) AndAlso row("UnitPrice2") <> 0 Then price = row("UnitPrice2")
         Dim pic As Image = Nothing
         If ProductsRemoteDataGridView.Columns("ColumnPIC").Visible Then
             pic = IIf(PictureBox1.Visible, PictureBox1.Image, PictureBox2.Image)

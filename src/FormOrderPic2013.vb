@@ -383,7 +383,8 @@ Partial Public Class FormOrderPic2013
         Else
             msg2 = "去除"
         End If
-        Dim price As Decimal = CDec(IIf(My.Settings.OrdersUsePrice2, UnitPriceTextBox2.Text, UnitPriceTextBox.Text))
+        Dim price As Decimal = row("UnitPrice")
+        If My.Settings.OrdersUsePrice2 AndAlso Not IsDBNull(row("UnitPrice2")) AndAlso row("UnitPrice2") <> 0 Then price = row("UnitPrice2")
         Dim pic As Image = Nothing
         If ColumnPIC.Visible Then
             pic = IIf(PicturePictureBox.Visible, PicturePictureBox.Image, PicturePictureBox2.Image)

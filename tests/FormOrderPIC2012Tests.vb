@@ -97,6 +97,9 @@ Public Class FormOrderPIC2012Tests
         Assert.Equal("1.50", form.UnitPriceTextBox2.Text)
         AddLine(1, "1")
         Assert.EndsWith("|1|2.20|测试乙|" & prefix & "-UB", Lines()(0))
+        ' Product C has no second price at all: the line takes its first price.
+        AddLine(2, "1")
+        Assert.EndsWith("|1|2.00|测试丙|" & prefix & "-UC", Lines()(1))
         Settings.OrdersUsePrice2 = False
         form.UnitPriceTextBox.Text = "abc"
         Assert.Equal("0.00", form.UnitPriceTextBox.Text)
@@ -281,6 +284,6 @@ Public Class FormOrderPIC2012Tests
             Pump()
         End While
         ' The run stops on the last row, before adding it.
-        Assert.Equal({prefix & "-A" & vbTab & "1" & vbTab & "1.50", prefix & "-B" & vbTab & "2" & vbTab & "4.00"}, IO.File.ReadAllLines(file))
+        Assert.Equal({prefix & "-A" & vbTab & "1" & vbTab & "1.5000", prefix & "-B" & vbTab & "2" & vbTab & "4.0000"}, IO.File.ReadAllLines(file))
     End Sub
 End Class

@@ -200,6 +200,6 @@ Public Class FormOrderPic2013Tests
         ' Each product in turn, its position as the quantity.
         Dim saved = IO.File.ReadAllLines(file)
         Assert.True(saved.Length >= 5)
-        Assert.Equal(Enumerable.Range(1, saved.Length).Select(Function(i) $"{prefix}-{i}{vbTab}{i}{vbTab}{i}.00"), saved)
+        Assert.Equal(Enumerable.Range(1, saved.Length).Select(Function(i) $"{prefix}-{i}{vbTab}{i}{vbTab}{i}.0000"), saved)
     End Sub
 End Class
