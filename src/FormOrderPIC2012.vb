@@ -462,14 +462,11 @@ Partial Public Class FormOrderPIC2012
         Else
             msg2 = "去除"
         End If
-        ' As the price boxes show it: a second price that is zero or missing takes the first.
-        Dim price As Decimal = row("UnitPrice")
-        If My.Settings.OrdersUsePrice2 AndAlso Not IsDBNull(row("UnitPrice2")) AndAlso row("UnitPrice2") <> 0 Then price = row("UnitPrice2")
         Dim pic As Image = Nothing
         If ProductsRemoteDataGridView.Columns("ColumnPIC").Visible Then
             pic = IIf(PictureBox1.Visible, PictureBox1.Image, PictureBox2.Image)
         End If
-        ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, price, pic, row("ProductName"), row("UserCode"))
+        ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, Order_Price(row), pic, row("ProductName"), row("UserCode"))
         calc()
     End Sub
 
@@ -507,8 +504,7 @@ Partial Public Class FormOrderPIC2012
             MsgBox(ex.Message)
             Exit Sub
         End Try
-        ProductsRemoteDataGridView.Rows.Clear()
-        calc()
+        ButtonReset_Click(sender, e)
     End Sub
 
     Private Sub ButtonFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFind.Click

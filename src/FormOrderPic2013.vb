@@ -383,13 +383,11 @@ Partial Public Class FormOrderPic2013
         Else
             msg2 = "去除"
         End If
-        Dim price As Decimal = row("UnitPrice")
-        If My.Settings.OrdersUsePrice2 AndAlso Not IsDBNull(row("UnitPrice2")) AndAlso row("UnitPrice2") <> 0 Then price = row("UnitPrice2")
         Dim pic As Image = Nothing
         If ColumnPIC.Visible Then
             pic = IIf(PicturePictureBox.Visible, PicturePictureBox.Image, PicturePictureBox2.Image)
         End If
-        ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, price, pic, row("ProductName"))
+        ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, Order_Price(row), pic, row("ProductName"))
         calc()
     End Sub
 

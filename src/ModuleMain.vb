@@ -72,6 +72,15 @@ Module ModuleMain
         Return FormatNumber_SaleGarritecBits(value)
     End Function
 
+    ''' <summary>
+    ''' The price an order line takes for a product of the list: its second price while OrdersUsePrice2
+    ''' is on, unless that is zero or missing (as the price-2 box shows it), else its first price.
+    ''' </summary>
+    Public Function Order_Price(ByVal product As DataRowView) As Decimal
+        If My.Settings.OrdersUsePrice2 AndAlso Not IsDBNull(product("UnitPrice2")) AndAlso product("UnitPrice2") <> 0 Then Return product("UnitPrice2")
+        Return product("UnitPrice")
+    End Function
+
     ''' <summary>Writes the order held in PidI/PidC/PidPrice to a text file, one line an item: code, quantity, price.</summary>
     Public Sub Save_P(ByVal path As String)
         Using sw As New StreamWriter(path, False)
