@@ -4,6 +4,14 @@
 ''' </summary>
 Public Class FormMainMenu
 
+    Private Sub FormMainMenu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A lock saved in an earlier run is in force from the start.
+        设置ToolStripMenuItem.Enabled = Not (My.Settings.isLock)
+        订单ToolStripMenuItem.Enabled = Not (My.Settings.isLock)
+        客户ToolStripMenuItem.Enabled = Not (My.Settings.isLock)
+        更新ToolStripMenuItem.Enabled = Not (My.Settings.isLock)
+    End Sub
+
     Private Sub 图片下单ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 图片下单ToolStripMenuItem.Click
         FormOrderPIC2012.Show()
         Is2012 = True

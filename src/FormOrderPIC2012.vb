@@ -396,6 +396,10 @@ Partial Public Class FormOrderPIC2012
     Private Sub FormOrderPIC2012_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The picture column follows the setting whenever it changes, e.g. in the config dialog.
         AddHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
+        ' A lock saved in an earlier run is in force when the screen opens.
+        Me.ButtonReset.Enabled = Not (My.Settings.isLock)
+        Me.LinkLabelConfig.Enabled = Not (My.Settings.isLock)
+        Me.LinkLabelUpdate.Enabled = Not (My.Settings.isLock)
     End Sub
 
     Private Sub FormOrderPIC2012_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing

@@ -256,6 +256,13 @@ Partial Public Class FormOrderPic2013
     ''' <summary>The row of the product list that the first place of the picture wall shows.</summary>
     Private pageStart As Integer
 
+    Private Sub FormOrderPic2013_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A lock saved in an earlier run is in force when the screen opens.
+        ButtonReset.Enabled = Not My.Settings.isLock
+        LinkLabelConfig.Enabled = Not My.Settings.isLock
+        LinkLabelUpdate.Enabled = Not My.Settings.isLock
+    End Sub
+
     Private Sub FormOrderPic2013_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' The product boxes only show the product: under Mono a value they cannot write back, such as
         ' an empty price 2, cancels the closing, so the screen closes all the same.
