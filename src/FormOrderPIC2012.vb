@@ -48,8 +48,8 @@ Partial Public Class FormOrderPIC2012
             ' When the setting is on, a zero second price takes the first price. IsNumeric runs
             ' first through AndAlso, so the non-short-circuit And parts only call CDbl on numeric
             ' text.
-            If IsNumeric(UnitPriceTextBox.Text) = True AndAlso IsNumeric(UnitPriceTextBox2.Text) = True AndAlso (My.Settings.OrdersUsePrice2 = True And CDbl(UnitPriceTextBox2.Text) = 0 And CDbl(UnitPriceTextBox.Text) <> 0) Then
-                UnitPriceTextBox2.Text = UnitPriceTextBox.Text
+            If IsNumeric(ProductsBindingSource.Current("UnitPrice")) = True AndAlso IsNumeric(UnitPriceTextBox2.Text) = True AndAlso (My.Settings.OrdersUsePrice2 = True And CDbl(UnitPriceTextBox2.Text) = 0 And CDbl(ProductsBindingSource.Current("UnitPrice")) <> 0) Then
+                UnitPriceTextBox2.Text = ProductsBindingSource.Current("UnitPrice")
             End If
 
         Catch ex As Exception
@@ -171,7 +171,8 @@ Partial Public Class FormOrderPIC2012
     Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOrder2010PIC_showPrice2.CheckedChanged
 
         ' The size and second-name fields show when checked, and the quantity-per-unit pair shows
-        ' when not.
+        ' when not. The setting is written first: the size box's own binding to it would undo the change.
+        My.Settings.Order2010PIC_showPrice2 = CheckBoxOrder2010PIC_showPrice2.Checked
         LabelSize.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
         ProductName2TextBox.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
         QuantityPerUnitTextBox.Visible = Not (CheckBoxOrder2010PIC_showPrice2.Checked)
@@ -459,7 +460,7 @@ Partial Public Class FormOrderPIC2012
     End Sub
 
     Private Sub ButtonADD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonADD.Click
-        If ProductsBindingSource.Current Is Nothing Then Exit Sub
+        If ProductsBindingSource.Current Is Nothing OrElse Not IsNumeric(TextBoxCantidad.Text) Then Exit Sub
         Dim row As DataRowView = ProductsBindingSource.Current
         If My.Settings.Language = "es-ES" Then
             msg2 = "Borra"

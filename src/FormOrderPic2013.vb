@@ -160,6 +160,11 @@ Partial Public Class FormOrderPic2013
         End Try
     End Sub
 
+    Private Sub ComboBox1_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox1.DropDown
+        ' Mono raises no MouseClick on a drop-down list: opening the list fills it.
+        ComboBox1_MouseClick(sender, Nothing)
+    End Sub
+
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' SelectedValue can be non-numeric while the list is binding, so no order is loaded then.
         If Not IsNumeric(ComboBox1.SelectedValue) Then
@@ -473,6 +478,8 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub CheckBoxOrder2010PIC_showPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOrder2010PIC_showPrice2.CheckedChanged
+        ' The setting is written first: the size box's own binding to it would undo the change.
+        My.Settings.Order2010PIC_showPrice2 = CheckBoxOrder2010PIC_showPrice2.Checked
         LabelSize.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
         ProductName2TextBox.Visible = CheckBoxOrder2010PIC_showPrice2.Checked
         QuantityPerUnitTextBox.Visible = Not (CheckBoxOrder2010PIC_showPrice2.Checked)
@@ -490,7 +497,7 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub ProductsRemoteDataGridView_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellMouseLeave
-        PicturePictureBox.Visible = False
+
     End Sub
 
     Private Sub UnitPriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitPriceTextBox.TextChanged
@@ -504,8 +511,8 @@ Partial Public Class FormOrderPic2013
     Private Sub UnitPriceTextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitPriceTextBox2.TextChanged
         Try
             ' With the setting on, a zero second price takes the first price.
-            If IsNumeric(UnitPriceTextBox.Text) = True AndAlso IsNumeric(UnitPriceTextBox2.Text) = True AndAlso (My.Settings.OrdersUsePrice2 = True And CDbl(UnitPriceTextBox2.Text) = 0 And CDbl(UnitPriceTextBox.Text) <> 0) Then
-                UnitPriceTextBox2.Text = UnitPriceTextBox.Text
+            If IsNumeric(ProductsBindingSource.Current("UnitPrice")) = True AndAlso IsNumeric(UnitPriceTextBox2.Text) = True AndAlso (My.Settings.OrdersUsePrice2 = True And CDbl(UnitPriceTextBox2.Text) = 0 And CDbl(ProductsBindingSource.Current("UnitPrice")) <> 0) Then
+                UnitPriceTextBox2.Text = ProductsBindingSource.Current("UnitPrice")
             End If
         Catch ex As Exception
         End Try

@@ -19,6 +19,7 @@ Public Class FormOrderPIC2012Tests
         Settings.isLock = False
         Settings.OrdersUsePrice2 = False
         Settings.Order2010PIC_noColPic = True
+        Settings.Order2010PIC_showPrice2 = False
         Settings.Language = ""
         For Each name In {"甲类", "乙类"}
             categories.Add(Convert.ToInt32(Execute("INSERT INTO [Categories] ([CategoryName]) VALUES (@p0); SELECT SCOPE_IDENTITY()", prefix & name)))
@@ -80,6 +81,9 @@ Public Class FormOrderPIC2012Tests
 
     <Fact>
     Public Sub AddIsEnabledOnlyForANumericQuantity()
+        ' The screen opens with the quantity box empty: 添加 adds nothing.
+        form.ButtonADD.PerformClick()
+        Assert.Empty(Lines())
         form.TextBoxCantidad.Text = "x"
         Assert.False(form.ButtonADD.Enabled)
         form.TextBoxCantidad.Text = "2.5"
@@ -91,10 +95,9 @@ Public Class FormOrderPIC2012Tests
         Settings.OrdersUsePrice2 = True
         form.ProductsBindingSource.Position = 1
         Assert.Equal("2.20", form.UnitPriceTextBox2.Text)
-        form.ProductsBindingSource.Position = 0
-        ' Product A has no second price: the box falls back to 0.00, then takes the first price.
-        form.UnitPriceTextBox2.Text = "0"
-        Assert.Equal("1.50", form.UnitPriceTextBox2.Text)
+        ' Product C has no second price: the box takes C's own first price, not the one shown before.
+        form.ProductsBindingSource.Position = 2
+        Assert.Equal("2.00", form.UnitPriceTextBox2.Text)
         AddLine(1, "1")
         Assert.EndsWith("|1|2.20|测试乙|" & prefix & "-UB", Lines()(0))
         ' Product C has no second price at all: the line takes its first price.
@@ -252,8 +255,10 @@ Public Class FormOrderPIC2012Tests
         Assert.Equal(If(form.CheckBoxPrice2.Checked, 2, 51), form.PanelP2.Top)
         form.CheckBoxOrder2010PIC_showPrice2.Checked = True
         Assert.True(form.PanelBulto2.Visible)
+        Assert.True(form.ProductName2TextBox.Visible)
         Assert.False(form.QuantityPerUnitTextBox.Visible)
         form.CheckBoxOrder2010PIC_showPrice2.Checked = False
+        Assert.False(form.ProductName2TextBox.Visible)
     End Sub
 
     <Fact>

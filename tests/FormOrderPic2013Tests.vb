@@ -18,6 +18,7 @@ Public Class FormOrderPic2013Tests
         Settings.isLock = False
         Settings.OrdersUsePrice2 = False
         Settings.Order2010PIC_noColPic = True
+        Settings.Order2010PIC_showPrice2 = False
         For i = 1 To 6
             ids.Add(AddProduct($"{prefix}-{i}", $"{prefix}-U{i}", "墙" & i, i, If(i = 5, Nothing, TestDatabase.PictureBytes()), ids.Count + 1))
         Next
@@ -109,7 +110,7 @@ Public Class FormOrderPic2013Tests
         Dim oid = CInt(Execute("SELECT MAX([OrderID]) FROM [Orders]"))
         Assert.Equal(prefix & "-U3", Execute("SELECT [UserCode] FROM [Order Details] WHERE [OrderID]=@p0 AND [Quantity]=3", oid))
         AnswerNextDialog(DialogResult.No)
-        Raise(form.ComboBox1, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Raise(form.ComboBox1, "OnDropDown", EventArgs.Empty)
         Pump()
         AnswerNextDialog(DialogResult.Yes)
         form.ComboBox1.SelectedValue = oid
@@ -170,6 +171,32 @@ Public Class FormOrderPic2013Tests
         form.ButtonHide2.PerformClick()
         Assert.False(form.ProductsRemoteDataGridView.Visible)
         Assert.Equal("△", form.ButtonHide2.Text)
+        form.CheckBoxOrder2010PIC_showPrice2.Checked = True
+        Assert.True(form.ProductName2TextBox.Visible)
+        form.CheckBoxOrder2010PIC_showPrice2.Checked = False
+        Assert.False(form.ProductName2TextBox.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub PriceTwoTakesTheCurrentProductsPrice()
+        Settings.OrdersUsePrice2 = True
+        Execute("UPDATE [Products] SET [UnitPrice2]=2.5 WHERE [ProductID]=@p0", ids(1))
+        form.ButtonFind.PerformClick()
+        form.ProductsBindingSource.Position = 1
+        Assert.Equal("2.50", form.UnitPriceTextBox2.Text)
+        ' The third product has no second price: the box takes its own first price.
+        form.ProductsBindingSource.Position = 2
+        Assert.Equal("3.00", form.UnitPriceTextBox2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub TheCurrentPictureStaysWhenThePointerLeavesTheLines()
+        form.TextBoxCantidad.Text = "1"
+        form.ButtonADD.PerformClick()
+        Raise(form.ProductsRemoteDataGridView, "OnCellMouseLeave", New DataGridViewCellEventArgs(0, 0))
+        Assert.True(form.PicturePictureBox.Visible)
+        form.ButtonADD.PerformClick()
+        Assert.NotNull(form.ProductsRemoteDataGridView.Rows(1).Cells("ColumnPIC").Value)
     End Sub
 
     <Fact>
