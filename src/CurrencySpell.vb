@@ -15,7 +15,7 @@ Public Class CurrencySpell
     Private Shared Nine As String = "Dziewięć"
     Private Shared Ten As String = "Dziesięć"
     Private Shared Eleven As String = "Jedenaście"
-    Private Shared Twelve As String = "Dwunastu"
+    Private Shared Twelve As String = "Dwanaście"
     Private Shared Thirteen As String = "Trzynaście"
     Private Shared Fourteen As String = "Czternaście"
     Private Shared Fifteen As String = "Piętnaście"

@@ -33,6 +33,8 @@ Public Class FormMainMenu
         CustomerInfoID = InputBox("客户号", "客户")
         If CustomerInfoID.Length = 0 Then Exit Sub
         FormClienteInfo.ShowDialog()
+        ' Disposed, so the next number starts afresh: a number with no customer gives empty values.
+        FormClienteInfo.Dispose()
         MsgBox(CustomerInfoID, MsgBoxStyle.OkOnly, "客户")
     End Sub
 

@@ -469,7 +469,11 @@ Partial Public Class FormOrderPIC2012
         End If
         Dim pic As Image = Nothing
         If ProductsRemoteDataGridView.Columns("ColumnPIC").Visible Then
-            pic = IIf(PictureBox1.Visible, PictureBox1.Image, PictureBox2.Image)
+            If PictureBox1.Visible Then
+                pic = PictureBox1.Image
+            Else
+                pic = PictureBox2.Image
+            End If
         End If
         ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, Order_Price(row), pic, row("ProductName"), row("UserCode"))
         calc()

@@ -5,11 +5,19 @@ Public Class FormOrderPIC_Config
 
     Private Sub FormOrderPIC_Config_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any language but es-ES keeps the Chinese texts.
-        ComboBoxLanguage.SelectedIndex = IIf(My.Settings.Language = "es-ES", 1, 0)
+        If My.Settings.Language = "es-ES" Then
+            ComboBoxLanguage.SelectedIndex = 1
+        Else
+            ComboBoxLanguage.SelectedIndex = 0
+        End If
     End Sub
 
     Private Sub ComboBoxLanguage_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxLanguage.SelectedIndexChanged
-        My.Settings.Language = IIf(ComboBoxLanguage.SelectedIndex = 1, "es-ES", "")
+        If ComboBoxLanguage.SelectedIndex = 1 Then
+            My.Settings.Language = "es-ES"
+        Else
+            My.Settings.Language = ""
+        End If
     End Sub
 
     Private Sub FormOrderPIC_Config_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed

@@ -255,7 +255,6 @@ Partial Public Class FormOrderPic2013
         End Try
     End Sub
 
-    Private Out_mem As Boolean 'memory out of range
     Private init As Boolean
     Private test_add As Boolean
     ''' <summary>The row of the product list that the first place of the picture wall shows.</summary>
@@ -336,7 +335,6 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click, PictureBox1.MouseHover, PictureBox2.Click, PictureBox2.MouseHover, PictureBox3.Click, PictureBox3.MouseHover
-        ' As PictureBox4_Click does with Label4 and CheckBox5.
         Dim k As Integer = Array.IndexOf(New PictureBox() {PictureBox1, PictureBox2, PictureBox3}, sender)
         Dim labels() As Label = {Label1, Label2, Label3}
         Dim checks() As CheckBox = {CheckBox2, CheckBox3, CheckBox4, CheckBox5}
@@ -352,7 +350,6 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub PictureBox1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDoubleClick, PictureBox2.MouseDoubleClick, PictureBox3.MouseDoubleClick
-        ' As PictureBox4_MouseDoubleClick does with Label4.
         Dim box As PictureBox = sender
         Dim label As Label = {Label1, Label2, Label3}(Array.IndexOf(New PictureBox() {PictureBox1, PictureBox2, PictureBox3}, box))
         If IsNumeric(label.Text) = True And box.Image IsNot Nothing Then
@@ -397,7 +394,11 @@ Partial Public Class FormOrderPic2013
         End If
         Dim pic As Image = Nothing
         If ColumnPIC.Visible Then
-            pic = IIf(PicturePictureBox.Visible, PicturePictureBox.Image, PicturePictureBox2.Image)
+            If PicturePictureBox.Visible Then
+                pic = PicturePictureBox.Image
+            Else
+                pic = PicturePictureBox2.Image
+            End If
         End If
         ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, Order_Price(row), pic, row("ProductName"))
         calc()
@@ -448,7 +449,11 @@ Partial Public Class FormOrderPic2013
 
     Private Sub ButtonHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide.Click
         ProductsBindingNavigator.Visible = Not (ProductsBindingNavigator.Visible)
-        ButtonHide.Text = IIf(ProductsBindingNavigator.Visible, "<<", ">>")
+        If ProductsBindingNavigator.Visible Then
+            ButtonHide.Text = "<<"
+        Else
+            ButtonHide.Text = ">>"
+        End If
         My.Settings.Order2010PIC_showNaviBar = ProductsBindingNavigator.Visible
         My.Settings.Save()
     End Sub
@@ -489,7 +494,11 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub CheckBoxPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxPrice2.CheckedChanged
-        PanelP2.Top = IIf(CheckBoxPrice2.Checked, 2, 51)
+        If CheckBoxPrice2.Checked Then
+            PanelP2.Top = 2
+        Else
+            PanelP2.Top = 51
+        End If
     End Sub
 
     Private Sub LinkLabelUpdate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelUpdate.LinkClicked
@@ -524,7 +533,6 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub TextBoxPID_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxPID.TextChanged
-        ' As FormOrderPIC2012's handler, with PicturePictureBox and PicturePictureBox2.
         Try
             ErrLocation = "A"
             If TextBoxPID.Text.Length > 0 Then
@@ -572,7 +580,6 @@ Partial Public Class FormOrderPic2013
             Catch ex2 As Exception
             End Try
             ErrLocation = "f"
-            Out_mem = True
             My.Settings.Order2010PIC_noColPic = False
             ColumnPIC.Visible = False
         End Try

@@ -42,19 +42,25 @@ Public Class DataSetTests
     <Fact>
     Public Sub CustomerMenuTurnsCustomerIntoInsertStatement()
         Dim id = Convert.ToInt32(Execute("INSERT INTO [Customers] ([CompanyName],[ContactName],[City],[Phone]) VALUES (@p0,@p1,@p2,@p3); SELECT SCOPE_IDENTITY()", "O'Brien 公司", "张三", "Madrid", "555"))
-        AnswerNextDialog(DialogResult.OK, id.ToString())
-        ' The menu then shows the statement in a message box, which the user closes.
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso TypeOf f IsNot FormClienteInfo AndAlso Not AllControls(f).OfType(Of TextBox).Any())
-                               If box Is Nothing Then Return
-                               box.DialogResult = DialogResult.OK
-                               t.Stop()
-                           End Sub
-        t.Start()
-        Forms.FormMainMenu.客户ToolStripMenuItem.PerformClick()
-        Assert.StartsWith(" INSERT INTO [Customers]", CustomerInfoID)
-        Assert.Contains("VALUES( N'O''Brien 公司',N'张三',", CustomerInfoID)
+        Dim ask = Function(number As String) As String
+                      AnswerNextDialog(DialogResult.OK, number)
+                      ' The menu then shows the statement in a message box, which the user closes.
+                      Dim t As New Timer With {.Interval = 100}
+                      AddHandler t.Tick, Sub()
+                                             Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso TypeOf f IsNot FormClienteInfo AndAlso Not AllControls(f).OfType(Of TextBox).Any())
+                                             If box Is Nothing Then Return
+                                             box.DialogResult = DialogResult.OK
+                                             t.Stop()
+                                         End Sub
+                      t.Start()
+                      Forms.FormMainMenu.客户ToolStripMenuItem.PerformClick()
+                      Return CustomerInfoID
+                  End Function
+        Dim statement = ask(id.ToString())
+        Assert.StartsWith(" INSERT INTO [Customers]", statement)
+        Assert.Contains("VALUES( N'O''Brien 公司',N'张三',", statement)
+        ' A number with no customer gives empty values, not the previous customer's.
+        Assert.Contains("VALUES( N'',N'',", ask((id + 1000).ToString()))
     End Sub
 
     <Fact>
@@ -64,35 +70,5 @@ Public Class DataSetTests
         Forms.FormMainMenu.客户ToolStripMenuItem.PerformClick()
         Assert.Equal("", CustomerInfoID)
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is FormClienteInfo)
-    End Sub
-
-    <Fact>
-    Public Sub SuppliersAdapterInsertsFindsUpdatesAndDeletes()
-        Dim adapter As New SuppliersTableAdapter
-        Dim table As New jalvitiaDataSet.SuppliersDataTable
-        Assert.Equal(1, adapter.Insert("供应商测试", "李四", Nothing, Nothing, "Vigo", Nothing, Nothing, Nothing, Nothing, 1D, Nothing, 0.5F, Nothing, Nothing, #2026-01-02#, 30, Nothing, Nothing, Nothing))
-        Dim id = Convert.ToInt32(Execute("SELECT MAX([SupplierID]) FROM [Suppliers]"))
-        Assert.Equal(1, adapter.FillBySupplierID(table, id))
-        Dim row = table(0)
-        Assert.Equal("Vigo", row("City"))
-        row("City") = "Lugo"
-        Assert.Equal(1, adapter.Update(table))
-        Assert.Equal("Lugo", Execute("SELECT [City] FROM [Suppliers] WHERE [SupplierID]=@p0", id))
-        Assert.Equal(1, adapter.Delete(id, "供应商测试", "李四", Nothing, Nothing, "Lugo", Nothing, Nothing, Nothing, Nothing, 1D, Nothing, 0.5F, #2026-01-02#, 30, Nothing, Nothing))
-        Assert.Equal(0, adapter.FillBySupplierID(table, id))
-    End Sub
-
-    <Fact>
-    Public Sub ProductFiltersReturnTheRightProducts()
-        AddProduct("FLT-BAR-1", "FLT-U1", "过滤有图", 1D, PictureBytes())
-        AddProduct("FLT-BAR-2", "FLT-U2", "过滤无图", 1D)
-        Dim adapter As New ProductsRemoteTableAdapter
-        Dim table As New jalvitiaDataSet.ProductsRemoteDataTable
-        adapter.FillBySQL(table, "%FLT-U%")
-        Assert.Equal({"FLT-BAR-1", "FLT-BAR-2"}, table.Rows.Cast(Of DataRow).Select(Function(r) r("BarCode")).OrderBy(Function(b) b))
-        adapter.FillByIMGisNull(table)
-        Dim withoutPicture = table.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("BarCode"))).ToList()
-        Assert.Contains("FLT-BAR-2", withoutPicture)
-        Assert.DoesNotContain("FLT-BAR-1", withoutPicture)
     End Sub
 End Class

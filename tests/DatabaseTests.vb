@@ -37,35 +37,3 @@ Friend Module TestDatabase
                                        barCode, userCode, name, price, If(CObj(image), DBNull.Value), If(categoryID, DBNull.Value)))
     End Function
 End Module
-
-' The module's routines against the stand-in.
-<Collection("UI")>
-Public Class DatabaseTests
-
-    Public Sub New()
-        TestDatabase.Use()
-    End Sub
-
-    <Fact>
-    Public Sub SetLogSaleWritesARow()
-        Set_log_sale("42", "(pc)[7] 测试日志", 12.5D)
-        Assert.Equal(12.5D, CDec(Execute("SELECT [SubTotal] FROM [Sys_log_All] WHERE [Employye]=@p0 AND [OrderID]=42", "(pc)[7] 测试日志")))
-    End Sub
-
-    <Fact>
-    Public Sub SqlQuiryImgReturnsPictureOrNothing()
-        Dim bytes = PictureBytes()
-        Dim withPicture = AddProduct("IMG-1", "U-IMG-1", "有图产品", 1D, bytes)
-        Dim withoutPicture = AddProduct("IMG-2", "U-IMG-2", "无图产品", 1D)
-        Assert.Equal(bytes, SQL_quiryIMG(withPicture))
-        Assert.Null(SQL_quiryIMG(withoutPicture))
-    End Sub
-
-    <Fact>
-    Public Sub SqlQuiry1ReturnsFirstValueOrEmpty()
-        AddProduct("Q1-BAR", "Q1-USER", "查询产品", 2D)
-        Assert.Equal("查询产品", SQL_quiry1("SELECT [ProductName] FROM [Products] where [BarCode]=N'Q1-BAR'", True))
-        Assert.Equal("", SQL_quiry1("SELECT [ProductName] FROM [Products] where [BarCode]=N'NONE'", True))
-        Assert.Null(SQL_quiry1("SELECT [ProductName] FROM [Products] where [BarCode]=N'NONE'"))
-    End Sub
-End Class

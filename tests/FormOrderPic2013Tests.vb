@@ -136,6 +136,10 @@ Public Class FormOrderPic2013Tests
         list.Close()
         Dim line = form.ProductsRemoteDataGridView.Rows(0)
         Assert.Equal({ids(3).ToString(), prefix & "-U4", "4", "4.00"}, {line.Cells("ProductID").Value.ToString(), line.Cells("BarCode").Value, CDec(line.Cells("Cantidad").Value).ToString("0.##"), CDec(line.Cells("price").Value).ToString("0.00")})
+        ' The total counts the loaded line; its name is looked up by the code in its barcode column, which no product has.
+        Raise(form.LabelTotal, "OnClick", EventArgs.Empty)
+        Assert.Equal("16.00", form.LabelTotal.Text)
+        Assert.Equal("", line.Cells("ColumnName").Value)
     End Sub
 
     <Fact>

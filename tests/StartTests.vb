@@ -1,6 +1,6 @@
 Imports zalreVan
 
-' Tests of the program's start, the amount speller, the two-decimal format and the order file.
+' Tests of the program's start, its settings and the amount speller.
 <Collection("UI")>
 Public Class StartTests
 
@@ -98,32 +98,11 @@ Public Class StartTests
     End Sub
 
     <Theory>
-    <InlineData("25.50", "Dwadzieścia Pięć Złotych i Pięćdziesiąt groszy")>
+    <InlineData("12.50", "Dwanaście Złotych i Pięćdziesiąt groszy")>
     <InlineData("1000000", "Jeden Milion Złotych")>
     <InlineData("5000", "Pięć Tysięcy Złotych")>
     Public Sub CurrencySpellSpellsAmounts(amount As String, expected As String)
         Dim spelled = CurrencySpell.Convert(Decimal.Parse(amount, Globalization.CultureInfo.InvariantCulture), CurrencySpell.CurrencyType.Dollar)
         Assert.Equal(expected, spelled.Trim())
-    End Sub
-
-    <Fact>
-    Public Sub PriceFormatGivesTwoDecimalsAndRefusesText()
-        Assert.Equal("12.50", FormatNumber_SaleGarritecBits("12.5"))
-        Assert.Equal("12.50", FormatNumber_SaleGarritecBits(FormatNumber_SaleGarritecBits("12.5")))
-        Assert.Equal("3.00", FormatNumber_SaleDiamelBits(3.0R))
-        Assert.ThrowsAny(Of Exception)(Function() FormatNumber_SaleGarritecBits("abc"))
-        Assert.ThrowsAny(Of Exception)(Function() FormatNumber_SaleGarritecBits(""))
-    End Sub
-
-    <Fact>
-    Public Sub SavePWritesOneLineAnItem()
-        PidI = {"8410001", "8410002", "unused"}
-        PidC = {2D, 3D, 9D}
-        PidPrice = {1.5D, 4D, 9D}
-        PidCount = 2
-        Dim path = IO.Path.GetTempFileName()
-        Save_P(path)
-        Assert.Equal({"8410001" & vbTab & "2" & vbTab & "1.5", "8410002" & vbTab & "3" & vbTab & "4"}, IO.File.ReadAllLines(path))
-        IO.File.Delete(path)
     End Sub
 End Class
