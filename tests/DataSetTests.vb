@@ -1,5 +1,4 @@
 Imports zalreVan
-Imports zalreVan.jalvitiaDataSetTableAdapters
 
 ' The typed data set and its table adapters, the order list and the customer screen.
 <Collection("UI")>

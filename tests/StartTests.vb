@@ -4,18 +4,15 @@ Imports zalreVan
 <Collection("UI")>
 Public Class StartTests
 
-    <Fact>
-    Public Sub StartOpensMainMenuWithItems()
-        Dim items As New List(Of String)
+    ''' <summary>Runs the program as it starts; once its main menu shows, hands the menu to onMenu, which closes it.</summary>
+    Private Shared Sub RunTheProgram(onMenu As Action(Of FormMainMenu))
+        Dim shown = False
         Dim onIdle As EventHandler =
             Sub(s, e)
                 Dim menu = Application.OpenForms.OfType(Of FormMainMenu)().FirstOrDefault()
-                If menu Is Nothing OrElse Not menu.Visible OrElse items.Count > 0 Then Return
-                For Each item As ToolStripItem In menu.MenuStrip1.Items
-                    items.Add(item.Name)
-                Next
-                items.Add(menu.ToolStripStatusLabel_Network.Name)
-                menu.Close()
+                If menu Is Nothing OrElse Not menu.Visible OrElse shown Then Return
+                shown = True
+                onMenu(menu)
             End Sub
         AddHandler Application.Idle, onIdle
         Try
@@ -23,6 +20,18 @@ Public Class StartTests
         Finally
             RemoveHandler Application.Idle, onIdle
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub StartOpensMainMenuWithItems()
+        Dim items As New List(Of String)
+        RunTheProgram(Sub(menu)
+                          For Each item As ToolStripItem In menu.MenuStrip1.Items
+                              items.Add(item.Name)
+                          Next
+                          items.Add(menu.ToolStripStatusLabel_Network.Name)
+                          menu.Close()
+                      End Sub)
         Assert.Equal(0, Application.OpenForms.Count)
         For Each name In {"设置ToolStripMenuItem", "订单ToolStripMenuItem", "客户ToolStripMenuItem", "更新ToolStripMenuItem", "图片下单ToolStripMenuItem", "图片墙下单ToolStripMenuItem", "ToolStripStatusLabel_Network"}
             Assert.Contains(name, items)
@@ -37,25 +46,19 @@ Public Class StartTests
         settings.Reload()
         TestDatabase.Use()
         Dim enabled As New List(Of Boolean)
-        Dim onIdle As EventHandler =
-            Sub(s, e)
-                Dim menu = Application.OpenForms.OfType(Of FormMainMenu)().FirstOrDefault()
-                If menu Is Nothing OrElse Not menu.Visible OrElse enabled.Count > 0 Then Return
-                enabled.AddRange({menu.设置ToolStripMenuItem.Enabled, menu.订单ToolStripMenuItem.Enabled, menu.客户ToolStripMenuItem.Enabled, menu.更新ToolStripMenuItem.Enabled})
-                menu.图片下单ToolStripMenuItem.PerformClick()
-                menu.图片墙下单ToolStripMenuItem.PerformClick()
-                Dim forms = Global.zalreVan.My.MyProject.Forms
-                enabled.AddRange({forms.FormOrderPIC2012.ButtonReset.Enabled, forms.FormOrderPIC2012.LinkLabelConfig.Enabled, forms.FormOrderPIC2012.LinkLabelUpdate.Enabled})
-                enabled.AddRange({forms.FormOrderPic2013.ButtonReset.Enabled, forms.FormOrderPic2013.LinkLabelConfig.Enabled, forms.FormOrderPic2013.LinkLabelUpdate.Enabled})
-                forms.FormOrderPIC2012.Close()
-                forms.FormOrderPic2013.Close()
-                menu.Close()
-            End Sub
-        AddHandler Application.Idle, onIdle
         Try
-            Call New Global.zalreVan.My.MyApplication().Run(New String() {})
+            RunTheProgram(Sub(menu)
+                              enabled.AddRange({menu.设置ToolStripMenuItem.Enabled, menu.订单ToolStripMenuItem.Enabled, menu.客户ToolStripMenuItem.Enabled, menu.更新ToolStripMenuItem.Enabled})
+                              menu.图片下单ToolStripMenuItem.PerformClick()
+                              menu.图片墙下单ToolStripMenuItem.PerformClick()
+                              Dim forms = Global.zalreVan.My.MyProject.Forms
+                              enabled.AddRange({forms.FormOrderPIC2012.ButtonReset.Enabled, forms.FormOrderPIC2012.LinkLabelConfig.Enabled, forms.FormOrderPIC2012.LinkLabelUpdate.Enabled})
+                              enabled.AddRange({forms.FormOrderPic2013.ButtonReset.Enabled, forms.FormOrderPic2013.LinkLabelConfig.Enabled, forms.FormOrderPic2013.LinkLabelUpdate.Enabled})
+                              forms.FormOrderPIC2012.Close()
+                              forms.FormOrderPic2013.Close()
+                              menu.Close()
+                          End Sub)
         Finally
-            RemoveHandler Application.Idle, onIdle
             settings.isLock = False
             settings.Save()
         End Try
