@@ -394,10 +394,10 @@ Partial Public Class FormOrderPic2013
         End If
         Dim pic As Image = Nothing
         If ColumnPIC.Visible Then
-            If PicturePictureBox.Visible Then
-                pic = PicturePictureBox.Image
-            Else
+            If PicturePictureBox2.Visible Then
                 pic = PicturePictureBox2.Image
+            Else
+                pic = PicturePictureBox.Image
             End If
         End If
         ProductsRemoteDataGridView.Rows.Add(row("ProductID"), row("BarCode"), CDec(TextBoxCantidad.Text), msg2, Order_Price(row), pic, row("ProductName"))
@@ -506,7 +506,7 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub ProductsRemoteDataGridView_CellMouseLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ProductsRemoteDataGridView.CellMouseLeave
-
+        PicturePictureBox.Visible = False
     End Sub
 
     Private Sub UnitPriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitPriceTextBox.TextChanged

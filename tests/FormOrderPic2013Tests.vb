@@ -198,7 +198,7 @@ Public Class FormOrderPic2013Tests
         form.TextBoxCantidad.Text = "1"
         form.ButtonADD.PerformClick()
         Raise(form.ProductsRemoteDataGridView, "OnCellMouseLeave", New DataGridViewCellEventArgs(0, 0))
-        Assert.True(form.PicturePictureBox.Visible)
+        Assert.False(form.PicturePictureBox.Visible)
         form.ButtonADD.PerformClick()
         Assert.NotNull(form.ProductsRemoteDataGridView.Rows(1).Cells("ColumnPIC").Value)
     End Sub
