@@ -41,8 +41,8 @@ Public Class CurrencySpell
     Private Shared H8Hundred As String = "osiemset"
     Private Shared H9Hundred As String = "dziewięćset"
     ''' <summary>
-    ''' The thousand word has three forms, and Dollout picks one from the last digit of the
-    ''' thousands group.
+    ''' The thousand word has three forms, and Dollout picks one from the last two digits of the
+    ''' thousands group and whether it is one.
     ''' </summary>
     Private Shared Thousand As String = "Tysiąc"
     Private Shared T234Thousand As String = "Tysiące"
@@ -287,11 +287,13 @@ Public Class CurrencySpell
                         End If
                     End If
                     ' The form comes from the group's last digit: 1 gives Tysiąc, 2 to 4 give
-                    ' Tysiące, and 0 or 5 to 9 give Tysięcy. For example, 5000 gives "Pięć Tysięcy
-                    ' Złotych".
+                    ' Tysiące, and 0 or 5 to 9 give Tysięcy; a group ending in 11 to 14, or above one
+                    ' and ending in 1, takes Tysięcy too. For example, 5000 gives "Pięć Tysięcy
+                    ' Złotych" and 21000 "Dwadzieścia Jeden Tysięcy Złotych".
                     If LastNum = 3 Then
                         If hasDot = "Y" Then
-                            Select Case TempStr.Substring(CurrPos - 1, 1)
+                            Dim ThousandGroup As Integer = CInt(Right(TempStr.Substring(0, CurrPos), 3))
+                            Select Case If((ThousandGroup Mod 100) \ 10 = 1 Or (ThousandGroup > 1 And ThousandGroup Mod 10 = 1), "0", TempStr.Substring(CurrPos - 1, 1))
                                 Case "0"
                                     Result = Result + T56789Thousand + " "
                                 Case "1"

@@ -308,6 +308,9 @@ Partial Public Class FormOrderPIC2012
 
     End Sub
 
+    ''' <summary>Counts the loads, so that a load knows when a later one has taken the grid.</summary>
+    Private loadNo As Integer
+
     Public Sub loadOrders(ByVal oid As Integer)
         If My.Settings.Language = "es-ES" Then
             msg1 = "Utilizar precio2"
@@ -318,39 +321,45 @@ Partial Public Class FormOrderPIC2012
         End If
         ' The existing rows are cleared so a second load does not append to the previous order.
         Me.ProductsRemoteDataGridView.Rows.Clear()
+        loadNo += 1
+        Dim thisLoad As Integer = loadNo
         Dim com1 As SqlCommand
 
         Dim DsCmd1 As SqlConnection
         DsCmd1 = New SqlConnection(My.Settings.ConnectionString)
-        DsCmd1.Open()
-        ' The sort column follows the export setting: barcode or user code.
-        If My.Settings.ExpOrderBuBarcode Then
-            com1 = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice  FROM [Order Details] where OrderID=@oid  order By [BarCode]", DsCmd1)
-        Else
-            com1 = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice   FROM [Order Details] where OrderID=@oid  order By [UserCode]", DsCmd1)
-        End If
-        com1.Parameters.AddWithValue("@oid", oid)
+        Using DsCmd1
+            DsCmd1.Open()
+            ' The sort column follows the export setting: barcode or user code.
+            If My.Settings.ExpOrderBuBarcode Then
+                com1 = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice  FROM [Order Details] where OrderID=@oid  order By [BarCode]", DsCmd1)
+            Else
+                com1 = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice   FROM [Order Details] where OrderID=@oid  order By [UserCode]", DsCmd1)
+            End If
+            com1.Parameters.AddWithValue("@oid", oid)
 
-        Dim myReader As SqlDataReader = com1.ExecuteReader()
-        While (myReader.Read())
-            Try
-                ' Column order: ID, user code, quantity, remove text, unit price. A row that fails
-                ' to convert, such as one with a null user code, is skipped without notice.
-                Me.ProductsRemoteDataGridView.Rows.Add(myReader.GetInt32(0), myReader.GetString(1), myReader.GetDecimal(2), msg2, myReader.GetDecimal(3))
-            Catch ex As Exception
-            End Try
-            ' DoEvents keeps the screen responsive, but it also lets other events run while the
-            ' load is still in progress.
-            Application.DoEvents()
-        End While
-        myReader.Close()
-        DsCmd1.Close()
+            Dim myReader As SqlDataReader = com1.ExecuteReader()
+            While (myReader.Read())
+                ' A load that another one started during DoEvents has cleared the grid for its own order.
+                If thisLoad <> loadNo Then Exit While
+                Try
+                    ' Column order: ID, user code, quantity, remove text, unit price. A null user code
+                    ' shows empty and a quantity of another number type is converted.
+                    Me.ProductsRemoteDataGridView.Rows.Add(myReader.GetInt32(0), myReader(1).ToString, CDec(myReader(2)), msg2, myReader.GetDecimal(3))
+                Catch ex As Exception
+                End Try
+                ' DoEvents keeps the screen responsive, but it also lets other events run while the
+                ' load is still in progress.
+                Application.DoEvents()
+            End While
+            myReader.Close()
+            DsCmd1.Close()
+        End Using
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
-            ' Locking needs no code, but unlocking needs the exact code compared below. Any other
-            ' input leaves the lock on.
+            ' Locking needs no code, but unlocking needs the exact code of the UnlockCode setting.
+            ' Any other input leaves the lock on.
             If My.Settings.isLock = True Then
                 If My.Settings.Language = "es-ES" Then
                     msg1 = "Codigo"
@@ -359,7 +368,7 @@ Partial Public Class FormOrderPIC2012
                     msg1 = "代码"
                     msg2 = "询问"
                 End If
-                If InputBox(msg1, msg2) = "0000" Then
+                If InputBox(msg1, msg2) = My.Settings.UnlockCode Then
                     My.Settings.isLock = False
                     My.Settings.Save()
                 End If

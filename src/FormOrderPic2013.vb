@@ -82,7 +82,7 @@ Partial Public Class FormOrderPic2013
 
     ''' <summary>
     ''' Rebuilds the PidI, PidC and PidPrice arrays and the total from the grid rows. When the grid
-    ''' is empty, nothing is touched, so the arrays and PriceTotal keep their previous values.
+    ''' is empty, the order is empty: no items and a total of 0.
     ''' </summary>
     Private Sub calc()
 
@@ -128,6 +128,10 @@ Partial Public Class FormOrderPic2013
                 End If
 
                 PriceTotal = iTotal
+            Else
+                PidCount = 0
+                PriceTotal = 0
+                LabelTotal.Text = "0.00"
             End If
         Catch ex As Exception
 
@@ -176,6 +180,9 @@ Partial Public Class FormOrderPic2013
     End Sub
 
 
+    ''' <summary>Counts the loads, so that a load knows when a later one has taken the grid.</summary>
+    Private loadNo As Integer
+
     Public Sub loadOrders(ByVal oid As Integer)
         If My.Settings.Language = "es-ES" Then
             msg1 = "Utilizar precio2"
@@ -187,36 +194,42 @@ Partial Public Class FormOrderPic2013
         End If
         ' The grid is cleared before the query, so a failed load leaves it empty.
         ProductsRemoteDataGridView.Rows.Clear()
+        loadNo += 1
+        Dim thisLoad As Integer = loadNo
 
 
         Dim con As New SqlClient.SqlConnection(My.Settings.ConnectionString)
-        con.Open()
-        Dim cmd As SqlClient.SqlCommand
-        ' The ExpOrderBuBarcode setting only changes the row order.
-        If My.Settings.ExpOrderBuBarcode = True Then
-            cmd = New SqlClient.SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice  FROM [Order Details] where OrderID=" & oid & "  order By [BarCode]", con)
-        Else
-            cmd = New SqlClient.SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice   FROM [Order Details] where OrderID=" & oid & "  order By [UserCode]", con)
-        End If
+        Using con
+            con.Open()
+            Dim cmd As SqlClient.SqlCommand
+            ' The ExpOrderBuBarcode setting only changes the row order.
+            If My.Settings.ExpOrderBuBarcode = True Then
+                cmd = New SqlClient.SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice  FROM [Order Details] where OrderID=" & oid & "  order By [BarCode]", con)
+            Else
+                cmd = New SqlClient.SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice   FROM [Order Details] where OrderID=" & oid & "  order By [UserCode]", con)
+            End If
 
-        Dim dtr As SqlClient.SqlDataReader = cmd.ExecuteReader
+            Dim dtr As SqlClient.SqlDataReader = cmd.ExecuteReader
 
-        Do While dtr.Read
+            Do While dtr.Read
+                ' A load that another one started during DoEvents has cleared the grid for its own order.
+                If thisLoad <> loadNo Then Exit Do
 
-            Try
-                ' Rows with null or mistyped fields are skipped silently.
-                ProductsRemoteDataGridView.Rows.Add(dtr.GetInt32(0), dtr.GetString(1), dtr.GetDecimal(2), msg2, dtr.GetDecimal(3))
-            Catch ex As Exception
+                Try
+                    ' A null user code shows empty and a quantity of another number type is converted.
+                    ProductsRemoteDataGridView.Rows.Add(dtr.GetInt32(0), dtr(1).ToString, CDec(dtr(2)), msg2, dtr.GetDecimal(3))
+                Catch ex As Exception
 
-            End Try
+                End Try
 
 
-            ' The UI stays responsive during long loads, but other events can run while the reader
-            ' is open.
-            Application.DoEvents()
-        Loop
-        dtr.Close()
-        con.Close()
+                ' The UI stays responsive during long loads, but other events can run while the reader
+                ' is open.
+                Application.DoEvents()
+            Loop
+            dtr.Close()
+            con.Close()
+        End Using
 
 
     End Sub
@@ -234,7 +247,7 @@ Partial Public Class FormOrderPic2013
                     msg1 = "代码"
                     msg2 = "询问"
                 End If
-                If InputBox(msg1, msg2) = "0000" Then
+                If InputBox(msg1, msg2) = My.Settings.UnlockCode Then
                     My.Settings.isLock = False
                     My.Settings.Save()
                 End If
@@ -416,7 +429,7 @@ Partial Public Class FormOrderPic2013
     End Sub
 
     Private Sub ButtonReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReset.Click
-        ' calc leaves an empty grid alone, so the total is cleared here.
+        ' The total is cleared here, as calc clears it for an empty grid.
         ProductsRemoteDataGridView.Rows.Clear()
         PidCount = 0
         PriceTotal = 0

@@ -3,7 +3,7 @@ Public Class FormOrderlists
     Private Sub FormOrderlists_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '这行代码将数据加载到表“JalvitiaDataSet.Orders”中。您可以根据需要移动或删除它。
         Try
-            ' Any fill error is swallowed, leaving the order list empty.
+            ' A fill error is shown, as a failed click on an order is, and the order list stays empty.
             OrdersTableAdapter.Fill(JalvitiaDataSet.Orders)
             ' Mono's grid takes its columns from the list it is bound to, so the lines grid is bound
             ' again once the orders, and with them the lines of the current order, are there.
@@ -11,7 +11,7 @@ Public Class FormOrderlists
             Order_DetailsDataGridView.DataSource = Order_DetailsBindingSource
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

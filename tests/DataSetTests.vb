@@ -36,6 +36,15 @@ Public Class DataSetTests
         form.Close()
         Assert.Contains(other, ids)
         Assert.Equal({"OL-1|OL-U1|2", "OL-2|OL-U2|3"}, shown)
+        ' With the database out of reach, opening the list says so.
+        Global.zalreVan.My.Settings("jalvitiaConnectionString") = "Data Source=127.0.0.1,1;Initial Catalog=jalvitia;User ID=sa;Password=sa;Connect Timeout=2"
+        Dim answer = AnswerNextDialog(DialogResult.OK)
+        Forms.FormMainMenu.订单ToolStripMenuItem.PerformClick()
+        Dim told = Not answer.Enabled
+        answer.Stop()
+        Forms.FormOrderlists.Close()
+        TestDatabase.Use()
+        Assert.True(told)
     End Sub
 
     <Fact>

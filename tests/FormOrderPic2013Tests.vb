@@ -163,8 +163,17 @@ Public Class FormOrderPic2013Tests
         Assert.True(Settings.isLock)
         Assert.False(Forms.FormMainMenu.客户ToolStripMenuItem.Enabled)
         Assert.False(form.LinkLabelUpdate.Enabled)
-        AnswerNextDialog(DialogResult.OK, "0000")
-        form.Button1.PerformClick()
+        ' The code is the UnlockCode setting's.
+        Settings("UnlockCode") = "2468"
+        Try
+            AnswerNextDialog(DialogResult.OK, "0000")
+            form.Button1.PerformClick()
+            Assert.True(Settings.isLock)
+            AnswerNextDialog(DialogResult.OK, "2468")
+            form.Button1.PerformClick()
+        Finally
+            Settings("UnlockCode") = "0000"
+        End Try
         Assert.False(Settings.isLock)
         Assert.True(Forms.FormMainMenu.客户ToolStripMenuItem.Enabled)
         form.ButtonHide.PerformClick()

@@ -104,6 +104,8 @@ Public Class StartTests
     <InlineData("12.50", "Dwanaście Złotych i Pięćdziesiąt groszy")>
     <InlineData("1000000", "Jeden Milion Złotych")>
     <InlineData("5000", "Pięć Tysięcy Złotych")>
+    <InlineData("12000", "Dwanaście Tysięcy Złotych")>
+    <InlineData("21000", "Dwadzieścia Jeden Tysięcy Złotych")>
     Public Sub CurrencySpellSpellsAmounts(amount As String, expected As String)
         Dim spelled = CurrencySpell.Convert(Decimal.Parse(amount, Globalization.CultureInfo.InvariantCulture), CurrencySpell.CurrencyType.Dollar)
         Assert.Equal(expected, spelled.Trim())

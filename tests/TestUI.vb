@@ -18,9 +18,9 @@ End Module
 Friend Module TestDialogs
     ''' <summary>
     ''' Answers the next modal dialog (MsgBox, InputBox) as a user would: types the text, if any, into
-    ''' its box and presses the button that gives the result.
+    ''' its box and presses the button that gives the result. The timer it returns stops once it has.
     ''' </summary>
-    Sub AnswerNextDialog(result As DialogResult, Optional text As String = Nothing)
+    Function AnswerNextDialog(result As DialogResult, Optional text As String = Nothing) As Timer
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick,
             Sub()
@@ -34,7 +34,8 @@ Friend Module TestDialogs
                 If button IsNot Nothing Then button.PerformClick() Else dialog.DialogResult = result
             End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     Function AllControls(parent As Control) As List(Of Control)
         Dim list As New List(Of Control)

@@ -22,9 +22,9 @@ Namespace My
             Call Set_log_sale("0", "(" & My.Computer.Name & ")[" & EmployeID & "][系统警告] 无法预料的错误 [" & ErrLocation & "] UnhandledException:" & e.Exception.Message, 9999)
 
 
-            ' IndexOf here is case-sensitive, so only messages with this exact casing show the
+            ' IndexOf here ignores case, so any out-of-memory message ("Out of memory.") shows the
             ' box; every other error is only logged.
-            If e.Exception.Message.IndexOf("Out Of Memory") <> -1 Then
+            If e.Exception.Message.IndexOf("Out Of Memory", StringComparison.OrdinalIgnoreCase) <> -1 Then
                 MsgBox("由于无法预料到的错误，系统可能会被关闭，请手工重新启动本系统。" & vbCrLf & _
                   "对于对您带来的不便，我们深感抱歉，" & vbCrLf & _
                   "请联络我们的技术人员以得到更进一步的改进信息。" & vbCrLf & vbCrLf & _

@@ -34,6 +34,14 @@ Namespace My
             End Get
         End Property
 
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("0000")> _
+        Public ReadOnly Property UnlockCode() As String
+            Get
+                Return CType(Me("UnlockCode"), String)
+            End Get
+        End Property
+
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("False")> _
         Public Property isLock() As Boolean
