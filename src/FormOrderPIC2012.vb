@@ -157,7 +157,7 @@ Partial Public Class FormOrderPIC2012
                 ErrLocation = "f"
                 Out_mem = True
                 ErrLocation = "g"
-                ' A False value hides the picture column through the CheckBox2_CheckedChanged_1
+                ' A False value hides the picture column through the MySettings_PropertyChanged
                 ' handler. The setting is not saved here.
                 My.Settings.Order2010PIC_noColPic = False
             Catch ex2 As Exception
@@ -168,7 +168,7 @@ Partial Public Class FormOrderPIC2012
     End Sub
 
 
-    Private Sub CheckBox4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOrder2010PIC_showPrice2.CheckedChanged
+    Private Sub CheckBoxOrder2010PIC_showPrice2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOrder2010PIC_showPrice2.CheckedChanged
 
         ' The size and second-name fields show when checked, and the quantity-per-unit pair shows
         ' when not. The setting is written first: the size box's own binding to it would undo the change.
@@ -182,13 +182,13 @@ Partial Public Class FormOrderPIC2012
         My.Settings.Save()
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelUpdate.LinkClicked
+    Private Sub LinkLabelUpdate_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabelUpdate.LinkClicked
         FormOrderPIC2010_Sync.Show()
     End Sub
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         FormOrderPIC2010_Sync.Show()
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide.Click
+    Private Sub ButtonHide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHide.Click
 
         ProductsBindingNavigator.Visible = Not (ProductsBindingNavigator.Visible)
         If ProductsBindingNavigator.Visible = False Then
@@ -221,7 +221,7 @@ Partial Public Class FormOrderPIC2012
         End If
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MySettings_PropertyChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' The init guard keeps setting changes made during form setup from touching the
             ' column.
@@ -323,21 +323,19 @@ Partial Public Class FormOrderPIC2012
         Me.ProductsRemoteDataGridView.Rows.Clear()
         loadNo += 1
         Dim thisLoad As Integer = loadNo
-        Dim com1 As SqlCommand
+        Dim cmd As SqlCommand
 
-        Dim DsCmd1 As SqlConnection
-        DsCmd1 = New SqlConnection(My.Settings.ConnectionString)
-        Using DsCmd1
-            DsCmd1.Open()
+        Using con As New SqlConnection(My.Settings.ConnectionString)
+            con.Open()
             ' The sort column follows the export setting: barcode or user code.
             If My.Settings.ExpOrderBuBarcode Then
-                com1 = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice  FROM [Order Details] where OrderID=@oid  order By [BarCode]", DsCmd1)
+                cmd = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice  FROM [Order Details] where OrderID=@oid  order By [BarCode]", con)
             Else
-                com1 = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice   FROM [Order Details] where OrderID=@oid  order By [UserCode]", DsCmd1)
+                cmd = New SqlCommand("SELECT ProductID, [UserCode],[Quantity],UnitPrice   FROM [Order Details] where OrderID=@oid  order By [UserCode]", con)
             End If
-            com1.Parameters.AddWithValue("@oid", oid)
+            cmd.Parameters.AddWithValue("@oid", oid)
 
-            Dim myReader As SqlDataReader = com1.ExecuteReader()
+            Dim myReader As SqlDataReader = cmd.ExecuteReader()
             While (myReader.Read())
                 ' A load that another one started during DoEvents has cleared the grid for its own order.
                 If thisLoad <> loadNo Then Exit While
@@ -352,7 +350,7 @@ Partial Public Class FormOrderPIC2012
                 Application.DoEvents()
             End While
             myReader.Close()
-            DsCmd1.Close()
+            con.Close()
         End Using
     End Sub
 
@@ -405,7 +403,7 @@ Partial Public Class FormOrderPIC2012
 
     Private Sub FormOrderPIC2012_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The picture column follows the setting whenever it changes, e.g. in the config dialog.
-        AddHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
+        AddHandler My.Settings.PropertyChanged, AddressOf MySettings_PropertyChanged
         ' A lock saved in an earlier run is in force when the screen opens.
         Me.ButtonReset.Enabled = Not (My.Settings.isLock)
         Me.LinkLabelConfig.Enabled = Not (My.Settings.isLock)
@@ -419,7 +417,7 @@ Partial Public Class FormOrderPIC2012
     End Sub
 
     Private Sub FormOrderPIC2012_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        RemoveHandler My.Settings.PropertyChanged, AddressOf CheckBox2_CheckedChanged_1
+        RemoveHandler My.Settings.PropertyChanged, AddressOf MySettings_PropertyChanged
     End Sub
 
     ''' <summary>
@@ -435,7 +433,7 @@ Partial Public Class FormOrderPIC2012
             MsgBox(ex.Message)
         End Try
         init = True
-        CheckBox2_CheckedChanged_1(Me, EventArgs.Empty)
+        MySettings_PropertyChanged(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>

@@ -140,7 +140,7 @@ Partial Public Class FormOrderPic2013
         TextBoxCantidad.Focus()
     End Sub
 
-    Private Sub LabelTotal_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTotal.Click
+    Private Sub LabelTotal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelTotal.Click
         showPrice = Not showPrice
         calc()
     End Sub
@@ -198,8 +198,7 @@ Partial Public Class FormOrderPic2013
         Dim thisLoad As Integer = loadNo
 
 
-        Dim con As New SqlClient.SqlConnection(My.Settings.ConnectionString)
-        Using con
+        Using con As New SqlClient.SqlConnection(My.Settings.ConnectionString)
             con.Open()
             Dim cmd As SqlClient.SqlCommand
             ' The ExpOrderBuBarcode setting only changes the row order.
