@@ -35,7 +35,7 @@ Partial Public Class FormOrderPIC2012
         Try
             ' Assigning Text raises this handler again, so the formatted value is formatted a
             ' second time. The format must give back the same text when run on its own output.
-            UnitPriceTextBox.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox.Text).ToString
+            UnitPriceTextBox.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox.Text)
         Catch ex As Exception
             ' Text that cannot be formatted falls back to zero rather than being left as typed.
             UnitPriceTextBox.Text = "0.00"
@@ -58,7 +58,7 @@ Partial Public Class FormOrderPIC2012
         Try
             ' This assignment re-enters the handler. The copy above only applies while the second
             ' price is still zero.
-            UnitPriceTextBox2.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox2.Text).ToString
+            UnitPriceTextBox2.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox2.Text)
         Catch ex As Exception
             UnitPriceTextBox2.Text = "0.00"
         End Try
@@ -146,10 +146,6 @@ Partial Public Class FormOrderPIC2012
                 Thread.Sleep(1000)
                 ErrLocation = "e"
                 GC.Collect()
-            Catch ex2 As Exception
-            End Try
-
-            Try
             Catch ex2 As Exception
             End Try
 
@@ -459,7 +455,7 @@ Partial Public Class FormOrderPIC2012
         PriceTotal = iTotal
         ' Hiding the price only masks the label.
         If showPrice Then
-            LabelTotal.Text = FormatNumber_SaleDiamelBits(iTotal).ToString
+            LabelTotal.Text = FormatNumber_SaleDiamelBits(iTotal)
         Else
             LabelTotal.Text = "0.00"
         End If

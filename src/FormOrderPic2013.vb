@@ -122,7 +122,7 @@ Partial Public Class FormOrderPic2013
                 Next
                 ' Hiding the price only masks the label; PriceTotal still receives the real total.
                 If showPrice Then
-                    LabelTotal.Text = FormatNumber_SaleDiamelBits(iTotal).ToString
+                    LabelTotal.Text = FormatNumber_SaleDiamelBits(iTotal)
                 Else
                     LabelTotal.Text = "0.00"
                 End If
@@ -523,7 +523,7 @@ Partial Public Class FormOrderPic2013
 
     Private Sub UnitPriceTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnitPriceTextBox.TextChanged
         Try
-            UnitPriceTextBox.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox.Text).ToString
+            UnitPriceTextBox.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox.Text)
         Catch ex As Exception
             UnitPriceTextBox.Text = "0.00"
         End Try
@@ -538,7 +538,7 @@ Partial Public Class FormOrderPic2013
         Catch ex As Exception
         End Try
         Try
-            UnitPriceTextBox2.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox2.Text).ToString
+            UnitPriceTextBox2.Text = FormatNumber_SaleGarritecBits(UnitPriceTextBox2.Text)
         Catch ex As Exception
             UnitPriceTextBox2.Text = "0.00"
         End Try

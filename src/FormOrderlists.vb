@@ -38,14 +38,10 @@ Public Class FormOrderlists
         ' Both version checks run independently, so if both flags are set, both sheet forms load
         ' the order.
         If Is2013 Then
-            Dim x As Integer
-            x = OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value
-            FormOrderPic2013.loadOrders(x)
+            FormOrderPic2013.loadOrders(OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value)
         End If
         If Is2012 Then
-            Dim y As Integer
-            y = OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value
-            FormOrderPIC2012.loadOrders(y)
+            FormOrderPIC2012.loadOrders(OrdersDataGridView.Item(0, OrdersDataGridView.CurrentRow.Index).Value)
         End If
     End Sub
 End Class
